@@ -1,0 +1,783 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMainQ1
+    Inherits System.Windows.Forms.Form
+
+    'Form은 Dispose를 재정의하여 구성 요소 목록을 정리합니다.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows Form 디자이너에 필요합니다.
+    Private components As System.ComponentModel.IContainer
+
+    '참고: 다음 프로시저는 Windows Form 디자이너에 필요합니다.
+    '수정하려면 Windows Form 디자이너를 사용하십시오.  
+    '코드 편집기를 사용하여 수정하지 마십시오.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMainQ1))
+        Me.panBack = New System.Windows.Forms.Panel()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.panControl = New System.Windows.Forms.Panel()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.pbar1 = New System.Windows.Forms.ProgressBar()
+        Me.btnQu21 = New System.Windows.Forms.Button()
+        Me.btnQu20 = New System.Windows.Forms.Button()
+        Me.btnQu19 = New System.Windows.Forms.Button()
+        Me.btnQu18 = New System.Windows.Forms.Button()
+        Me.btnQu17 = New System.Windows.Forms.Button()
+        Me.btnQu16 = New System.Windows.Forms.Button()
+        Me.btnQu15 = New System.Windows.Forms.Button()
+        Me.btnQu14 = New System.Windows.Forms.Button()
+        Me.btnQu13 = New System.Windows.Forms.Button()
+        Me.btnQu12 = New System.Windows.Forms.Button()
+        Me.btnQu11 = New System.Windows.Forms.Button()
+        Me.btnQu10 = New System.Windows.Forms.Button()
+        Me.btnQu9 = New System.Windows.Forms.Button()
+        Me.btnQu8 = New System.Windows.Forms.Button()
+        Me.btnQu7 = New System.Windows.Forms.Button()
+        Me.btnQu6 = New System.Windows.Forms.Button()
+        Me.btnQu5 = New System.Windows.Forms.Button()
+        Me.btnQu4 = New System.Windows.Forms.Button()
+        Me.btnQu3 = New System.Windows.Forms.Button()
+        Me.btnQu2 = New System.Windows.Forms.Button()
+        Me.btnQu1 = New System.Windows.Forms.Button()
+        Me.panExamView = New System.Windows.Forms.Panel()
+        Me.panTitle = New System.Windows.Forms.Panel()
+        Me.lblExTitle = New System.Windows.Forms.TextBox()
+        Me.panExamView2 = New System.Windows.Forms.Panel()
+        Me.picExamView2 = New System.Windows.Forms.PictureBox()
+        Me.panExamView1 = New System.Windows.Forms.Panel()
+        Me.picExamView1 = New System.Windows.Forms.PictureBox()
+        Me.lblExNo = New System.Windows.Forms.Label()
+        Me.lblTimerA = New System.Windows.Forms.Label()
+        Me.picClose = New System.Windows.Forms.PictureBox()
+        Me.lblTitle = New System.Windows.Forms.Label()
+        Me.lblExamID = New System.Windows.Forms.Label()
+        Me.lblName = New System.Windows.Forms.Label()
+        Me.picUserPhoto = New System.Windows.Forms.PictureBox()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.picShow = New System.Windows.Forms.PictureBox()
+        Me.panBack.SuspendLayout()
+        Me.panControl.SuspendLayout()
+        Me.panExamView.SuspendLayout()
+        Me.panTitle.SuspendLayout()
+        Me.panExamView2.SuspendLayout()
+        CType(Me.picExamView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.panExamView1.SuspendLayout()
+        CType(Me.picExamView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picClose, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picUserPhoto, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picShow, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'panBack
+        '
+        Me.panBack.BackgroundImage = CType(resources.GetObject("panBack.BackgroundImage"), System.Drawing.Image)
+        Me.panBack.Controls.Add(Me.Label1)
+        Me.panBack.Controls.Add(Me.panControl)
+        Me.panBack.Controls.Add(Me.panExamView)
+        Me.panBack.Controls.Add(Me.lblTimerA)
+        Me.panBack.Controls.Add(Me.picClose)
+        Me.panBack.Controls.Add(Me.lblTitle)
+        Me.panBack.Controls.Add(Me.lblExamID)
+        Me.panBack.Controls.Add(Me.lblName)
+        Me.panBack.Location = New System.Drawing.Point(45, 10)
+        Me.panBack.Name = "panBack"
+        Me.panBack.Size = New System.Drawing.Size(1000, 750)
+        Me.panBack.TabIndex = 5
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Font = New System.Drawing.Font("Arial", 26.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.Tomato
+        Me.Label1.Location = New System.Drawing.Point(836, 708)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(159, 41)
+        Me.Label1.TabIndex = 235
+        Me.Label1.Text = "Example"
+        '
+        'panControl
+        '
+        Me.panControl.BackColor = System.Drawing.Color.Transparent
+        Me.panControl.Controls.Add(Me.btnClose)
+        Me.panControl.Controls.Add(Me.pbar1)
+        Me.panControl.Controls.Add(Me.btnQu21)
+        Me.panControl.Controls.Add(Me.btnQu20)
+        Me.panControl.Controls.Add(Me.btnQu19)
+        Me.panControl.Controls.Add(Me.btnQu18)
+        Me.panControl.Controls.Add(Me.btnQu17)
+        Me.panControl.Controls.Add(Me.btnQu16)
+        Me.panControl.Controls.Add(Me.btnQu15)
+        Me.panControl.Controls.Add(Me.btnQu14)
+        Me.panControl.Controls.Add(Me.btnQu13)
+        Me.panControl.Controls.Add(Me.btnQu12)
+        Me.panControl.Controls.Add(Me.btnQu11)
+        Me.panControl.Controls.Add(Me.btnQu10)
+        Me.panControl.Controls.Add(Me.btnQu9)
+        Me.panControl.Controls.Add(Me.btnQu8)
+        Me.panControl.Controls.Add(Me.btnQu7)
+        Me.panControl.Controls.Add(Me.btnQu6)
+        Me.panControl.Controls.Add(Me.btnQu5)
+        Me.panControl.Controls.Add(Me.btnQu4)
+        Me.panControl.Controls.Add(Me.btnQu3)
+        Me.panControl.Controls.Add(Me.btnQu2)
+        Me.panControl.Controls.Add(Me.btnQu1)
+        Me.panControl.Location = New System.Drawing.Point(56, 101)
+        Me.panControl.Name = "panControl"
+        Me.panControl.Size = New System.Drawing.Size(930, 35)
+        Me.panControl.TabIndex = 234
+        '
+        'btnClose
+        '
+        Me.btnClose.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnClose.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnClose.Location = New System.Drawing.Point(830, 4)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(96, 26)
+        Me.btnClose.TabIndex = 235
+        Me.btnClose.Text = "케이블링 닫기"
+        Me.btnClose.UseVisualStyleBackColor = False
+        '
+        'pbar1
+        '
+        Me.pbar1.ForeColor = System.Drawing.Color.Green
+        Me.pbar1.Location = New System.Drawing.Point(7, 25)
+        Me.pbar1.Name = "pbar1"
+        Me.pbar1.Size = New System.Drawing.Size(817, 7)
+        Me.pbar1.Style = System.Windows.Forms.ProgressBarStyle.Continuous
+        Me.pbar1.TabIndex = 224
+        Me.pbar1.Value = 100
+        '
+        'btnQu21
+        '
+        Me.btnQu21.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu21.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu21.FlatAppearance.BorderSize = 0
+        Me.btnQu21.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu21.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu21.ForeColor = System.Drawing.Color.Black
+        Me.btnQu21.Location = New System.Drawing.Point(787, 3)
+        Me.btnQu21.Name = "btnQu21"
+        Me.btnQu21.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu21.TabIndex = 204
+        Me.btnQu21.TabStop = False
+        Me.btnQu21.Text = "21"
+        Me.btnQu21.UseVisualStyleBackColor = False
+        Me.btnQu21.Visible = False
+        '
+        'btnQu20
+        '
+        Me.btnQu20.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu20.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu20.FlatAppearance.BorderSize = 0
+        Me.btnQu20.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu20.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu20.ForeColor = System.Drawing.Color.Black
+        Me.btnQu20.Location = New System.Drawing.Point(749, 3)
+        Me.btnQu20.Name = "btnQu20"
+        Me.btnQu20.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu20.TabIndex = 203
+        Me.btnQu20.TabStop = False
+        Me.btnQu20.Text = "20"
+        Me.btnQu20.UseVisualStyleBackColor = False
+        Me.btnQu20.Visible = False
+        '
+        'btnQu19
+        '
+        Me.btnQu19.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu19.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu19.FlatAppearance.BorderSize = 0
+        Me.btnQu19.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu19.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu19.ForeColor = System.Drawing.Color.Black
+        Me.btnQu19.Location = New System.Drawing.Point(710, 3)
+        Me.btnQu19.Name = "btnQu19"
+        Me.btnQu19.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu19.TabIndex = 202
+        Me.btnQu19.TabStop = False
+        Me.btnQu19.Text = "19"
+        Me.btnQu19.UseVisualStyleBackColor = False
+        Me.btnQu19.Visible = False
+        '
+        'btnQu18
+        '
+        Me.btnQu18.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu18.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu18.FlatAppearance.BorderSize = 0
+        Me.btnQu18.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu18.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu18.ForeColor = System.Drawing.Color.Black
+        Me.btnQu18.Location = New System.Drawing.Point(671, 3)
+        Me.btnQu18.Name = "btnQu18"
+        Me.btnQu18.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu18.TabIndex = 201
+        Me.btnQu18.TabStop = False
+        Me.btnQu18.Text = "18"
+        Me.btnQu18.UseVisualStyleBackColor = False
+        Me.btnQu18.Visible = False
+        '
+        'btnQu17
+        '
+        Me.btnQu17.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu17.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu17.FlatAppearance.BorderSize = 0
+        Me.btnQu17.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu17.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu17.ForeColor = System.Drawing.Color.Black
+        Me.btnQu17.Location = New System.Drawing.Point(632, 3)
+        Me.btnQu17.Name = "btnQu17"
+        Me.btnQu17.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu17.TabIndex = 200
+        Me.btnQu17.TabStop = False
+        Me.btnQu17.Text = "17"
+        Me.btnQu17.UseVisualStyleBackColor = False
+        Me.btnQu17.Visible = False
+        '
+        'btnQu16
+        '
+        Me.btnQu16.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu16.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu16.FlatAppearance.BorderSize = 0
+        Me.btnQu16.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu16.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu16.ForeColor = System.Drawing.Color.Black
+        Me.btnQu16.Location = New System.Drawing.Point(593, 3)
+        Me.btnQu16.Name = "btnQu16"
+        Me.btnQu16.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu16.TabIndex = 199
+        Me.btnQu16.TabStop = False
+        Me.btnQu16.Text = "16"
+        Me.btnQu16.UseVisualStyleBackColor = False
+        Me.btnQu16.Visible = False
+        '
+        'btnQu15
+        '
+        Me.btnQu15.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu15.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu15.FlatAppearance.BorderSize = 0
+        Me.btnQu15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu15.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu15.ForeColor = System.Drawing.Color.Black
+        Me.btnQu15.Location = New System.Drawing.Point(554, 3)
+        Me.btnQu15.Name = "btnQu15"
+        Me.btnQu15.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu15.TabIndex = 198
+        Me.btnQu15.TabStop = False
+        Me.btnQu15.Text = "15"
+        Me.btnQu15.UseVisualStyleBackColor = False
+        Me.btnQu15.Visible = False
+        '
+        'btnQu14
+        '
+        Me.btnQu14.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu14.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu14.FlatAppearance.BorderSize = 0
+        Me.btnQu14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu14.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu14.ForeColor = System.Drawing.Color.Black
+        Me.btnQu14.Location = New System.Drawing.Point(515, 3)
+        Me.btnQu14.Name = "btnQu14"
+        Me.btnQu14.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu14.TabIndex = 197
+        Me.btnQu14.TabStop = False
+        Me.btnQu14.Text = "14"
+        Me.btnQu14.UseVisualStyleBackColor = False
+        Me.btnQu14.Visible = False
+        '
+        'btnQu13
+        '
+        Me.btnQu13.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu13.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu13.FlatAppearance.BorderSize = 0
+        Me.btnQu13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu13.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu13.ForeColor = System.Drawing.Color.Black
+        Me.btnQu13.Location = New System.Drawing.Point(476, 3)
+        Me.btnQu13.Name = "btnQu13"
+        Me.btnQu13.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu13.TabIndex = 196
+        Me.btnQu13.TabStop = False
+        Me.btnQu13.Text = "13"
+        Me.btnQu13.UseVisualStyleBackColor = False
+        Me.btnQu13.Visible = False
+        '
+        'btnQu12
+        '
+        Me.btnQu12.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu12.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu12.FlatAppearance.BorderSize = 0
+        Me.btnQu12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu12.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu12.ForeColor = System.Drawing.Color.Black
+        Me.btnQu12.Location = New System.Drawing.Point(437, 3)
+        Me.btnQu12.Name = "btnQu12"
+        Me.btnQu12.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu12.TabIndex = 195
+        Me.btnQu12.TabStop = False
+        Me.btnQu12.Text = "12"
+        Me.btnQu12.UseVisualStyleBackColor = False
+        Me.btnQu12.Visible = False
+        '
+        'btnQu11
+        '
+        Me.btnQu11.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu11.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu11.FlatAppearance.BorderSize = 0
+        Me.btnQu11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu11.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu11.ForeColor = System.Drawing.Color.Black
+        Me.btnQu11.Location = New System.Drawing.Point(398, 3)
+        Me.btnQu11.Name = "btnQu11"
+        Me.btnQu11.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu11.TabIndex = 194
+        Me.btnQu11.TabStop = False
+        Me.btnQu11.Text = "11"
+        Me.btnQu11.UseVisualStyleBackColor = False
+        Me.btnQu11.Visible = False
+        '
+        'btnQu10
+        '
+        Me.btnQu10.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu10.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu10.FlatAppearance.BorderSize = 0
+        Me.btnQu10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu10.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu10.ForeColor = System.Drawing.Color.Black
+        Me.btnQu10.Location = New System.Drawing.Point(359, 3)
+        Me.btnQu10.Name = "btnQu10"
+        Me.btnQu10.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu10.TabIndex = 193
+        Me.btnQu10.TabStop = False
+        Me.btnQu10.Text = "10"
+        Me.btnQu10.UseVisualStyleBackColor = False
+        Me.btnQu10.Visible = False
+        '
+        'btnQu9
+        '
+        Me.btnQu9.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu9.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu9.FlatAppearance.BorderSize = 0
+        Me.btnQu9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu9.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu9.ForeColor = System.Drawing.Color.Black
+        Me.btnQu9.Location = New System.Drawing.Point(320, 3)
+        Me.btnQu9.Name = "btnQu9"
+        Me.btnQu9.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu9.TabIndex = 192
+        Me.btnQu9.TabStop = False
+        Me.btnQu9.Text = "9"
+        Me.btnQu9.UseVisualStyleBackColor = False
+        Me.btnQu9.Visible = False
+        '
+        'btnQu8
+        '
+        Me.btnQu8.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu8.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu8.FlatAppearance.BorderSize = 0
+        Me.btnQu8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu8.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu8.ForeColor = System.Drawing.Color.Black
+        Me.btnQu8.Location = New System.Drawing.Point(281, 3)
+        Me.btnQu8.Name = "btnQu8"
+        Me.btnQu8.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu8.TabIndex = 191
+        Me.btnQu8.TabStop = False
+        Me.btnQu8.Text = "8"
+        Me.btnQu8.UseVisualStyleBackColor = False
+        Me.btnQu8.Visible = False
+        '
+        'btnQu7
+        '
+        Me.btnQu7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu7.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu7.FlatAppearance.BorderSize = 0
+        Me.btnQu7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu7.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu7.ForeColor = System.Drawing.Color.Black
+        Me.btnQu7.Location = New System.Drawing.Point(242, 3)
+        Me.btnQu7.Name = "btnQu7"
+        Me.btnQu7.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu7.TabIndex = 190
+        Me.btnQu7.TabStop = False
+        Me.btnQu7.Text = "7"
+        Me.btnQu7.UseVisualStyleBackColor = False
+        Me.btnQu7.Visible = False
+        '
+        'btnQu6
+        '
+        Me.btnQu6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu6.FlatAppearance.BorderSize = 0
+        Me.btnQu6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu6.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu6.ForeColor = System.Drawing.Color.Black
+        Me.btnQu6.Location = New System.Drawing.Point(203, 3)
+        Me.btnQu6.Name = "btnQu6"
+        Me.btnQu6.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu6.TabIndex = 189
+        Me.btnQu6.TabStop = False
+        Me.btnQu6.Text = "6"
+        Me.btnQu6.UseVisualStyleBackColor = False
+        Me.btnQu6.Visible = False
+        '
+        'btnQu5
+        '
+        Me.btnQu5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu5.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu5.FlatAppearance.BorderSize = 0
+        Me.btnQu5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu5.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu5.ForeColor = System.Drawing.Color.Black
+        Me.btnQu5.Location = New System.Drawing.Point(164, 3)
+        Me.btnQu5.Name = "btnQu5"
+        Me.btnQu5.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu5.TabIndex = 188
+        Me.btnQu5.TabStop = False
+        Me.btnQu5.Text = "5"
+        Me.btnQu5.UseVisualStyleBackColor = False
+        Me.btnQu5.Visible = False
+        '
+        'btnQu4
+        '
+        Me.btnQu4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu4.FlatAppearance.BorderSize = 0
+        Me.btnQu4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu4.ForeColor = System.Drawing.Color.Black
+        Me.btnQu4.Location = New System.Drawing.Point(125, 3)
+        Me.btnQu4.Name = "btnQu4"
+        Me.btnQu4.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu4.TabIndex = 187
+        Me.btnQu4.TabStop = False
+        Me.btnQu4.Text = "4"
+        Me.btnQu4.UseVisualStyleBackColor = False
+        Me.btnQu4.Visible = False
+        '
+        'btnQu3
+        '
+        Me.btnQu3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu3.FlatAppearance.BorderSize = 0
+        Me.btnQu3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu3.ForeColor = System.Drawing.Color.Black
+        Me.btnQu3.Location = New System.Drawing.Point(86, 3)
+        Me.btnQu3.Name = "btnQu3"
+        Me.btnQu3.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu3.TabIndex = 186
+        Me.btnQu3.TabStop = False
+        Me.btnQu3.Text = "3"
+        Me.btnQu3.UseVisualStyleBackColor = False
+        Me.btnQu3.Visible = False
+        '
+        'btnQu2
+        '
+        Me.btnQu2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu2.FlatAppearance.BorderSize = 0
+        Me.btnQu2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu2.ForeColor = System.Drawing.Color.Black
+        Me.btnQu2.Location = New System.Drawing.Point(47, 3)
+        Me.btnQu2.Name = "btnQu2"
+        Me.btnQu2.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu2.TabIndex = 185
+        Me.btnQu2.TabStop = False
+        Me.btnQu2.Text = "2"
+        Me.btnQu2.UseVisualStyleBackColor = False
+        Me.btnQu2.Visible = False
+        '
+        'btnQu1
+        '
+        Me.btnQu1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnQu1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnQu1.FlatAppearance.BorderSize = 0
+        Me.btnQu1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnQu1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnQu1.ForeColor = System.Drawing.Color.Black
+        Me.btnQu1.Location = New System.Drawing.Point(8, 3)
+        Me.btnQu1.Name = "btnQu1"
+        Me.btnQu1.Size = New System.Drawing.Size(37, 20)
+        Me.btnQu1.TabIndex = 184
+        Me.btnQu1.TabStop = False
+        Me.btnQu1.Text = "1"
+        Me.btnQu1.UseVisualStyleBackColor = False
+        Me.btnQu1.Visible = False
+        '
+        'panExamView
+        '
+        Me.panExamView.BackColor = System.Drawing.Color.FromArgb(CType(CType(17, Byte), Integer), CType(CType(97, Byte), Integer), CType(CType(158, Byte), Integer))
+        Me.panExamView.Controls.Add(Me.panTitle)
+        Me.panExamView.Controls.Add(Me.panExamView2)
+        Me.panExamView.Controls.Add(Me.panExamView1)
+        Me.panExamView.Controls.Add(Me.lblExNo)
+        Me.panExamView.Location = New System.Drawing.Point(100, 195)
+        Me.panExamView.Name = "panExamView"
+        Me.panExamView.Size = New System.Drawing.Size(820, 439)
+        Me.panExamView.TabIndex = 233
+        '
+        'panTitle
+        '
+        Me.panTitle.BackColor = System.Drawing.Color.White
+        Me.panTitle.Controls.Add(Me.lblExTitle)
+        Me.panTitle.Location = New System.Drawing.Point(10, 29)
+        Me.panTitle.Name = "panTitle"
+        Me.panTitle.Size = New System.Drawing.Size(800, 115)
+        Me.panTitle.TabIndex = 11
+        '
+        'lblExTitle
+        '
+        Me.lblExTitle.BackColor = System.Drawing.Color.White
+        Me.lblExTitle.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblExTitle.Font = New System.Drawing.Font("굴림", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.lblExTitle.Location = New System.Drawing.Point(3, 4)
+        Me.lblExTitle.Multiline = True
+        Me.lblExTitle.Name = "lblExTitle"
+        Me.lblExTitle.ReadOnly = True
+        Me.lblExTitle.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.lblExTitle.Size = New System.Drawing.Size(794, 107)
+        Me.lblExTitle.TabIndex = 1
+        Me.lblExTitle.Text = "[문제 1] 번 입니다.[문제 1] 번 입니다.[문제 1] 번 입니다.[문제 1] 번 입니다." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "1" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "2" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "3" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "4"
+        '
+        'panExamView2
+        '
+        Me.panExamView2.AutoScroll = True
+        Me.panExamView2.BackColor = System.Drawing.Color.FromArgb(CType(CType(17, Byte), Integer), CType(CType(97, Byte), Integer), CType(CType(158, Byte), Integer))
+        Me.panExamView2.Controls.Add(Me.picExamView2)
+        Me.panExamView2.Location = New System.Drawing.Point(410, 146)
+        Me.panExamView2.Name = "panExamView2"
+        Me.panExamView2.Size = New System.Drawing.Size(400, 282)
+        Me.panExamView2.TabIndex = 10
+        '
+        'picExamView2
+        '
+        Me.picExamView2.BackColor = System.Drawing.Color.White
+        Me.picExamView2.BackgroundImage = CType(resources.GetObject("picExamView2.BackgroundImage"), System.Drawing.Image)
+        Me.picExamView2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.picExamView2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.picExamView2.Location = New System.Drawing.Point(0, 0)
+        Me.picExamView2.Margin = New System.Windows.Forms.Padding(0)
+        Me.picExamView2.Name = "picExamView2"
+        Me.picExamView2.Size = New System.Drawing.Size(400, 282)
+        Me.picExamView2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picExamView2.TabIndex = 0
+        Me.picExamView2.TabStop = False
+        '
+        'panExamView1
+        '
+        Me.panExamView1.AutoScroll = True
+        Me.panExamView1.BackColor = System.Drawing.Color.FromArgb(CType(CType(17, Byte), Integer), CType(CType(97, Byte), Integer), CType(CType(158, Byte), Integer))
+        Me.panExamView1.Controls.Add(Me.picExamView1)
+        Me.panExamView1.Location = New System.Drawing.Point(10, 146)
+        Me.panExamView1.Name = "panExamView1"
+        Me.panExamView1.Size = New System.Drawing.Size(400, 282)
+        Me.panExamView1.TabIndex = 9
+        '
+        'picExamView1
+        '
+        Me.picExamView1.BackColor = System.Drawing.Color.White
+        Me.picExamView1.BackgroundImage = CType(resources.GetObject("picExamView1.BackgroundImage"), System.Drawing.Image)
+        Me.picExamView1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.picExamView1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.picExamView1.Location = New System.Drawing.Point(0, 0)
+        Me.picExamView1.Margin = New System.Windows.Forms.Padding(0)
+        Me.picExamView1.Name = "picExamView1"
+        Me.picExamView1.Size = New System.Drawing.Size(400, 282)
+        Me.picExamView1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picExamView1.TabIndex = 0
+        Me.picExamView1.TabStop = False
+        '
+        'lblExNo
+        '
+        Me.lblExNo.BackColor = System.Drawing.Color.Transparent
+        Me.lblExNo.Dock = System.Windows.Forms.DockStyle.Top
+        Me.lblExNo.Font = New System.Drawing.Font("굴림", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.lblExNo.ForeColor = System.Drawing.Color.White
+        Me.lblExNo.Location = New System.Drawing.Point(0, 0)
+        Me.lblExNo.Name = "lblExNo"
+        Me.lblExNo.Size = New System.Drawing.Size(820, 27)
+        Me.lblExNo.TabIndex = 2
+        Me.lblExNo.Text = "문제 보기"
+        Me.lblExNo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblTimerA
+        '
+        Me.lblTimerA.BackColor = System.Drawing.Color.Transparent
+        Me.lblTimerA.Font = New System.Drawing.Font("돋움", 20.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.lblTimerA.ForeColor = System.Drawing.Color.Green
+        Me.lblTimerA.Location = New System.Drawing.Point(59, 55)
+        Me.lblTimerA.Name = "lblTimerA"
+        Me.lblTimerA.Size = New System.Drawing.Size(139, 26)
+        Me.lblTimerA.TabIndex = 229
+        Me.lblTimerA.Text = "00:00:00"
+        Me.lblTimerA.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'picClose
+        '
+        Me.picClose.BackColor = System.Drawing.Color.Transparent
+        Me.picClose.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.picClose.Image = CType(resources.GetObject("picClose.Image"), System.Drawing.Image)
+        Me.picClose.Location = New System.Drawing.Point(636, 708)
+        Me.picClose.Name = "picClose"
+        Me.picClose.Size = New System.Drawing.Size(50, 30)
+        Me.picClose.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.picClose.TabIndex = 232
+        Me.picClose.TabStop = False
+        Me.picClose.Visible = False
+        '
+        'lblTitle
+        '
+        Me.lblTitle.BackColor = System.Drawing.Color.Transparent
+        Me.lblTitle.Font = New System.Drawing.Font("굴림", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.lblTitle.Location = New System.Drawing.Point(256, 38)
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Size = New System.Drawing.Size(493, 23)
+        Me.lblTitle.TabIndex = 52
+        Me.lblTitle.Text = "제2014-08회 국가공인 네트워크관리사 2급 실기 정기 시험"
+        Me.lblTitle.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblExamID
+        '
+        Me.lblExamID.BackColor = System.Drawing.Color.White
+        Me.lblExamID.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblExamID.Font = New System.Drawing.Font("굴림", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.lblExamID.Location = New System.Drawing.Point(853, 21)
+        Me.lblExamID.Name = "lblExamID"
+        Me.lblExamID.Size = New System.Drawing.Size(121, 22)
+        Me.lblExamID.TabIndex = 51
+        Me.lblExamID.Text = "A000000000"
+        Me.lblExamID.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblName
+        '
+        Me.lblName.BackColor = System.Drawing.Color.White
+        Me.lblName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblName.Font = New System.Drawing.Font("돋움", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.lblName.Location = New System.Drawing.Point(853, 55)
+        Me.lblName.Name = "lblName"
+        Me.lblName.Size = New System.Drawing.Size(121, 22)
+        Me.lblName.TabIndex = 50
+        Me.lblName.Text = "홍길동"
+        Me.lblName.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'picUserPhoto
+        '
+        Me.picUserPhoto.BackColor = System.Drawing.Color.White
+        Me.picUserPhoto.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.picUserPhoto.Location = New System.Drawing.Point(1051, 381)
+        Me.picUserPhoto.Name = "picUserPhoto"
+        Me.picUserPhoto.Size = New System.Drawing.Size(85, 110)
+        Me.picUserPhoto.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picUserPhoto.TabIndex = 49
+        Me.picUserPhoto.TabStop = False
+        Me.picUserPhoto.Visible = False
+        '
+        'Timer1
+        '
+        Me.Timer1.Interval = 1000
+        '
+        'picShow
+        '
+        Me.picShow.BackColor = System.Drawing.Color.White
+        Me.picShow.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.picShow.Location = New System.Drawing.Point(1056, 287)
+        Me.picShow.Margin = New System.Windows.Forms.Padding(0)
+        Me.picShow.Name = "picShow"
+        Me.picShow.Size = New System.Drawing.Size(100, 50)
+        Me.picShow.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.picShow.TabIndex = 50
+        Me.picShow.TabStop = False
+        Me.picShow.Visible = False
+        '
+        'frmMainQ1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(63, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(1165, 770)
+        Me.Controls.Add(Me.picShow)
+        Me.Controls.Add(Me.picUserPhoto)
+        Me.Controls.Add(Me.panBack)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmMainQ1"
+        Me.Text = "케이블링"
+        Me.panBack.ResumeLayout(False)
+        Me.panBack.PerformLayout()
+        Me.panControl.ResumeLayout(False)
+        Me.panExamView.ResumeLayout(False)
+        Me.panTitle.ResumeLayout(False)
+        Me.panTitle.PerformLayout()
+        Me.panExamView2.ResumeLayout(False)
+        CType(Me.picExamView2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.panExamView1.ResumeLayout(False)
+        CType(Me.picExamView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picClose, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picUserPhoto, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picShow, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents panBack As System.Windows.Forms.Panel
+    Friend WithEvents panExamView As System.Windows.Forms.Panel
+    Friend WithEvents panExamView2 As System.Windows.Forms.Panel
+    Friend WithEvents picExamView2 As System.Windows.Forms.PictureBox
+    Friend WithEvents panExamView1 As System.Windows.Forms.Panel
+    Friend WithEvents picExamView1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picClose As System.Windows.Forms.PictureBox
+    Friend WithEvents lblTimerA As System.Windows.Forms.Label
+    Friend WithEvents lblTitle As System.Windows.Forms.Label
+    Friend WithEvents lblExamID As System.Windows.Forms.Label
+    Friend WithEvents lblName As System.Windows.Forms.Label
+    Friend WithEvents picUserPhoto As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents lblExNo As System.Windows.Forms.Label
+    Friend WithEvents panTitle As System.Windows.Forms.Panel
+    Friend WithEvents panControl As System.Windows.Forms.Panel
+    Friend WithEvents pbar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents btnQu21 As System.Windows.Forms.Button
+    Friend WithEvents btnQu20 As System.Windows.Forms.Button
+    Friend WithEvents btnQu19 As System.Windows.Forms.Button
+    Friend WithEvents btnQu18 As System.Windows.Forms.Button
+    Friend WithEvents btnQu17 As System.Windows.Forms.Button
+    Friend WithEvents btnQu16 As System.Windows.Forms.Button
+    Friend WithEvents btnQu15 As System.Windows.Forms.Button
+    Friend WithEvents btnQu14 As System.Windows.Forms.Button
+    Friend WithEvents btnQu13 As System.Windows.Forms.Button
+    Friend WithEvents btnQu12 As System.Windows.Forms.Button
+    Friend WithEvents btnQu11 As System.Windows.Forms.Button
+    Friend WithEvents btnQu10 As System.Windows.Forms.Button
+    Friend WithEvents btnQu9 As System.Windows.Forms.Button
+    Friend WithEvents btnQu8 As System.Windows.Forms.Button
+    Friend WithEvents btnQu7 As System.Windows.Forms.Button
+    Friend WithEvents btnQu6 As System.Windows.Forms.Button
+    Friend WithEvents btnQu5 As System.Windows.Forms.Button
+    Friend WithEvents btnQu4 As System.Windows.Forms.Button
+    Friend WithEvents btnQu3 As System.Windows.Forms.Button
+    Friend WithEvents btnQu2 As System.Windows.Forms.Button
+    Friend WithEvents btnQu1 As System.Windows.Forms.Button
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents picShow As System.Windows.Forms.PictureBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblExTitle As System.Windows.Forms.TextBox
+End Class

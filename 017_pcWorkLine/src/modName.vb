@@ -1,0 +1,57 @@
+Module modName
+    '目录
+    Public pDirMain As String = "c:\icqatest\" '主目录
+    Public pDirUserInfo As String = "c:\icqatest\userinfo\" '用户信息目录
+    Public pDirUserData As String = "c:\icqatest\userdata\" '对比用户数据
+    Public pDirbackup As String = "c:\icqatest\backdir\" '备份目录
+    Public pDirExam As String = "c:\icqatest\exam\" '考试题库目录
+    Public pDirExamTemp As String = "c:\icqatest\exam\temp\" '临时题库目录
+    '文件
+    Public pFileUserInfo As String = "userinfo.inf" '用户信息文件
+    '变量
+    Public pAdmin As String = "A0000000" '管理员密码
+    Public pUseTime As Long '考试时间
+    Public pExamID As String '考试编号
+    Public pExamType As String '考试卷种
+    Public pUserInfo() As String '登陆用户信息
+    Public pSaveOk As Boolean '数据是否是保存成功
+    Public pQKey() As String '答案索引
+    Public pQValue() As String '答案值
+    Public pdgView As DataView   '数据集视图
+    '屏蔽危险标签函数
+    Public Function TagCheck(ByVal strT As String) As String
+        ' Nothing compares equal to "" in VB, so Nothing also returns "".
+        If strT = "" Then
+            TagCheck = ""
+            Exit Function
+        End If
+        ' & is escaped first so the ampersands added by later escapes stay intact; "a<b,c" becomes
+        ' "a&lt;b&#44;c".
+        strT = Replace(strT, "&", "&amp;")
+        strT = Replace(strT, "'", "&#39;")
+        strT = Replace(strT, ",", "&#44;")
+        strT = Replace(strT, """", "&#34;")
+        ' Script tags are removed before < and > are escaped, since they would not match
+        ' afterwards. Only exact lowercase tags match.
+        strT = Replace(strT, "<script>", "")
+        strT = Replace(strT, "</script>", "")
+        strT = Replace(strT, "<", "&lt;")
+        strT = Replace(strT, ">", "&gt;")
+        TagCheck = strT
+    End Function
+    '还原危险标签函数
+    Public Function DeTagCheck(ByVal strT As String) As String
+        If strT = "" Then
+            DeTagCheck = ""
+            Exit Function
+        End If
+        strT = Replace(strT, "&amp;", "&")
+        strT = Replace(strT, "&#39;", "'")
+        strT = Replace(strT, "&#44;", ",")
+        strT = Replace(strT, "&#46;", ".")
+        strT = Replace(strT, "&#34;", """")
+        strT = Replace(strT, "&lt;", "<")
+        strT = Replace(strT, "&gt;", ">")
+        DeTagCheck = strT
+    End Function
+End Module
