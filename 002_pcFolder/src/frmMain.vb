@@ -123,7 +123,7 @@ Public Class frmMain
                 End If
             End If
 
-            If pQKey.Length > 0 Then
+            If pQKey.Length > 2 Then
                 If Not pQKey(2) = "" Then
                     tList = Split(pQValue(2), ChrW(17))
 

@@ -58,6 +58,9 @@ Public Class mdiMain
                     Dim WInfo() As String = Split(lstrText, Chr(16))
                     If WInfo.Length > 1 Then
                         pUserInfo = WInfo
+                        pExamID = pUserInfo(1)
+                        pUseTime = Val(pUserInfo(4))
+                        pExamType = pUserInfo(5)
                     End If
 
                 Case Else

@@ -1,0 +1,16 @@
+#!/bin/bash
+# Builds the suite and its stand-ins into bin/, then runs every test under Xvfb, with the path shim
+# and a temporary WINDRIVE_ROOT. Installs nothing; exits non-zero on any failure.
+set -euo pipefail
+cd "$(dirname "$0")"
+mkdir -p bin
+gcc -shared -fPIC -O2 -Wall -o bin/winpath.so stubs/winpath/winpath.c -ldl
+dotnet build icqatest.sln -nologo -clp:ErrorsOnly
+
+PACKAGES=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+WINDRIVE_ROOT=$(mktemp -d)
+export WINDRIVE_ROOT
+trap 'rm -rf "$WINDRIVE_ROOT"' EXIT
+export PATH="$PWD/stubs/notepad:$PATH"
+xvfb-run -a env LD_PRELOAD="$PWD/bin/winpath.so" \
+    mono "$PACKAGES/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" bin/Tests.dll -noshadow -parallel none "$@"
