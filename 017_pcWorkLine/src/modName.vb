@@ -18,6 +18,33 @@ Module modName
     Public pQKey() As String '答案索引
     Public pQValue() As String '答案值
     Public pdgView As DataView   '数据集视图
+    Public vdgView As DataView   ' the nt tools' data view (ntDHCP, ntEvent, ntTerminal)
+    ' pcBios
+    Public pMsg As String        ' text of the message boxes
+    Public pmsgSave As String    ' text of the saving box
+    Public pMsgID As Integer     ' menu (kindsort) whose row the password box sets
+    Public pStep As Integer      ' menu whose sub-menu is open
+    Public pMenuSubN() As Integer ' item count of each menu's sub-menu
+    Public pR2() As Integer      ' selected item of each menu's sub-menu
+    ' pcDiskmgr
+    Public pLastID As Integer    ' highest disk or volume id used
+    Public pVolSel As Integer    ' selected row of the volume grid
+    Public pDiskSel As Integer   ' selected row of the disk grid
+    Public pOpenMode As Boolean  ' VHD: False = create, True = attach
+    Public pDiskSize As Single   ' VHD size
+    Public pDiskUnit As String   ' VHD size unit: MB, GB or TB
+    Public pDir As String        ' VHD file path
+    Public pDrive As String      ' drive letter "(X:)" or ""
+    Public pVolum As String      ' volume label
+    Public pFat As String        ' file system
+    ' ntDHCP, ntTerminal
+    Public pidx As String        ' idx of the row a dialog works on
+    ' ntTerminal
+    Public pNetname As String    ' server name
+    Public pUser As String       ' user or group picked in frmUserGet
+    Public vUserView As DataView ' users and groups (UName, UGroup)
+    ' pcRegistry
+    Public pRow As Integer = -1  ' row of frmMain.lvEx being edited, -1 = none
     '屏蔽危险标签函数
     Public Function TagCheck(ByVal strT As String) As String
         ' Nothing compares equal to "" in VB, so Nothing also returns "".
