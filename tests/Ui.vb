@@ -74,6 +74,11 @@ Public Module Ui
         Return If(fld Is Nothing, f.Text, CStr(fld.GetValue(f)))
     End Function
 
+    ''' <summary>Raises a control's event as Windows would, through its protected On... method (e.g. "OnKeyUp").</summary>
+    Public Sub Raise(ByVal ctrl As Control, ByVal onMethod As String, ByVal args As EventArgs)
+        ctrl.GetType().GetMethod(onMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(ctrl, {args})
+    End Sub
+
     ''' <summary>Closes every window and forgets queued answers and messages.</summary>
     Public Sub Reset()
         Run(Sub()
