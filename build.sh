@@ -13,4 +13,4 @@ export WINDRIVE_ROOT
 trap 'rm -rf "$WINDRIVE_ROOT"' EXIT
 export PATH="$PWD/stubs/notepad:$PATH"
 xvfb-run -a env LD_PRELOAD="$PWD/bin/winpath.so" \
-    mono "$PACKAGES/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" bin/Tests.dll -noshadow -parallel none "$@"
+    mono "$PACKAGES/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" bin/Tests.dll bin/PcSysInfoTests.dll -noshadow -parallel none "$@"
