@@ -51,6 +51,18 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>Runs the code on the next visible form of type T (a modal dialog the code under test opens), once.</summary>
+    Public Sub WhenShown(Of T As Form)(ByVal code As Action(Of T))
+        Dim tm As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                If f Is Nothing Then Exit Sub
+                                tm.Dispose()
+                                code(f)
+                            End Sub
+        tm.Start()
+    End Sub
+
     ''' <summary>Processes pending window messages for the given time.</summary>
     Public Sub Pump(Optional ByVal ms As Integer = 200)
         Dim stopAt = DateTime.Now.AddMilliseconds(ms)

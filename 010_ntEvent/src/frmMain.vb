@@ -252,7 +252,7 @@ Public Class frmMain
                     ' appended to vTmp with CRLF until a line ends with a quote. The joined text
                     ' then replaces the Value of the last event added.
                     If Strings.Left(vTmpAry(5), 1) = Chr(34) Then
-                        vTmp = vTmpAry(5)
+                        vTmp = vTmpAry(5) & vbCrLf
                     Else
                         vTmp = ""
                     End If
