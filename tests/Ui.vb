@@ -8,6 +8,7 @@ Imports System.Threading
 Public Module Ui
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private ReadOnly Answers As New Queue(Of DialogResult)
+    Private ReadOnly Modals As New Queue(Of Action(Of Form))
     Private WithEvents Watch As System.Windows.Forms.Timer
     Private ReadOnly Worker As Thread = StartWorker()
 
@@ -51,6 +52,20 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>The next modal forms other than message boxes are handed to these, in order, once shown; each should close its form.</summary>
+    Public Sub OnModal(ParamArray actions() As Action(Of Form))
+        For Each a In actions
+            Modals.Enqueue(a)
+        Next
+    End Sub
+
+    ''' <summary>Raises KeyUp on the control for each key, as a key released there would (a form with KeyPreview gets its children's keys).</summary>
+    Public Sub KeyUp(ByVal c As Control, ParamArray keys() As Keys)
+        For Each k In keys
+            GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+        Next
+    End Sub
+
     ''' <summary>Processes pending window messages for the given time.</summary>
     Public Sub Pump(Optional ByVal ms As Integer = 200)
         Dim stopAt = DateTime.Now.AddMilliseconds(ms)
@@ -65,6 +80,8 @@ Public Module Ui
             If f.Modal AndAlso f.Visible AndAlso f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(MessageText(f))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Cancel)
+            ElseIf f.Modal AndAlso f.Visible AndAlso Modals.Count > 0 Then
+                Modals.Dequeue()(f)
             End If
         Next
     End Sub
@@ -81,6 +98,7 @@ Public Module Ui
                     f.Dispose()
                 Next
                 Answers.Clear()
+                Modals.Clear()
                 Messages.Clear()
             End Sub)
     End Sub
