@@ -12,5 +12,8 @@ WINDRIVE_ROOT=$(mktemp -d)
 export WINDRIVE_ROOT
 trap 'rm -rf "$WINDRIVE_ROOT"' EXIT
 export PATH="$PWD/stubs/notepad:$PATH"
-xvfb-run -a env LD_PRELOAD="$PWD/bin/winpath.so" \
-    mono "$PACKAGES/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" bin/Tests.dll bin/PcSysInfoTests.dll -noshadow -parallel none "$@"
+# One runner a test assembly: Mono aborts when one runner goes on to a second assembly.
+for tests in bin/Tests.dll bin/PcSysInfoTests.dll; do
+    xvfb-run -a env LD_PRELOAD="$PWD/bin/winpath.so" \
+        mono "$PACKAGES/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" "$tests" -noshadow -parallel none "$@"
+done

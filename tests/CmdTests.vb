@@ -13,7 +13,7 @@ Public Class CmdTests
 
     Private Shared Sub Press(ByVal key As Keys, ByVal selected As String, ByVal index As Integer)
         Dim box = F.Form1.TextBox1
-        Ui.Raise(box, "OnKeyUp", New KeyEventArgs(key))
+        Ui.KeyUp(box, key)
         Dim p = box.GetPositionFromCharIndex(index)
         Assert.Equal(p + New Size(box.Location), F.Form1.lbl1.Location)
         Assert.Equal(selected & "- " & p.X & "/" & p.Y, F.Form1.Text)

@@ -54,7 +54,7 @@ Public Class NtEventTests
         Ui.Run(Sub()
                    Start()
                    Dim node = SelectLog("시스템")
-                   Ui.WhenShown(Of frmFilter)(Sub(d)
+                   Ui.OnModal(Of frmFilter)(Sub(d)
                                                   d.chkLevel3.Checked = True
                                                   d.btnOK.PerformClick()
                                               End Sub)
@@ -75,7 +75,7 @@ Public Class NtEventTests
                    Start()
                    SelectLog("시스템")
                    F.frmMain.lvlevel2.Items(3).Selected = True
-                   Ui.WhenShown(Of frmEvent)(Sub(d)
+                   Ui.OnModal(Of frmEvent)(Sub(d)
                                                  shown = d.lblEventID.Text & "|" & d.lblName.Text & "|" & d.txtValue.Text
                                                  d.btnCopy.PerformClick()
                                                  d.btnClose.PerformClick()
@@ -96,7 +96,7 @@ Public Class NtEventTests
         Ui.Run(Sub()
                    Start()
                    SelectLog("보안")
-                   Ui.WhenShown(Of frmProp)(Sub(d)
+                   Ui.OnModal(Of frmProp)(Sub(d)
                                                 d.nudMax.Value = 40960
                                                 d.rdoFull3.Checked = True
                                                 d.btnOK.PerformClick()
@@ -119,7 +119,7 @@ Public Class NtEventTests
                    Assert.Equal("경고|오류", node.Tag)
                    Assert.Equal(3, F.frmMain.lvlevel2.Items.Count)
                    SelectLog("보안")
-                   Ui.WhenShown(Of frmProp)(Sub(d)
+                   Ui.OnModal(Of frmProp)(Sub(d)
                                                 maxSize = d.nudMax.Value
                                                 full3 = d.rdoFull3.Checked
                                                 d.btnCancel.PerformClick()

@@ -7,7 +7,10 @@ Imports System.Threading
 ''' </summary>
 Public Module Ui
     Private ReadOnly Work As New BlockingCollection(Of Action)
-    Private ReadOnly Answers As New Queue(Of DialogResult)
+    Private ReadOnly Answers As New ConcurrentQueue(Of DialogResult)
+    Private ReadOnly Modals As New ConcurrentQueue(Of Tuple(Of Type, Action(Of Form)))
+    Private ReadOnly Busy As New HashSet(Of Form)
+    Private ModalFailure As Exception
     Private WithEvents Watch As System.Windows.Forms.Timer
     Private ReadOnly Worker As Thread = StartWorker()
 
@@ -27,7 +30,7 @@ Public Module Ui
         Return t
     End Function
 
-    ''' <summary>Runs the code on the UI thread and rethrows what it throws.</summary>
+    ''' <summary>Runs the code on the UI thread and rethrows what it, or a queued modal step, throws.</summary>
     Public Sub Run(ByVal code As Action)
         Dim failure As Exception = Nothing
         Using done As New ManualResetEventSlim
@@ -37,6 +40,8 @@ Public Module Ui
                          Catch ex As Exception
                              failure = ex
                          End Try
+                         If ModalFailure IsNot Nothing Then failure = ModalFailure
+                         ModalFailure = Nothing
                          done.Set()
                      End Sub)
             If Not done.Wait(60000) Then Throw New TimeoutException("UI code did not finish")
@@ -44,23 +49,28 @@ Public Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    ''' <summary>The next modal dialogs close with these results, in order; an unexpected one gets Cancel.</summary>
+    ''' <summary>The next message boxes close with these results, in order; an unexpected one gets Cancel.</summary>
     Public Sub Answer(ParamArray results() As DialogResult)
         For Each r In results
             Answers.Enqueue(r)
         Next
     End Sub
 
-    ''' <summary>Runs the code on the next visible form of type T (a modal dialog the code under test opens), once.</summary>
-    Public Sub WhenShown(Of T As Form)(ByVal code As Action(Of T))
-        Dim tm As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                If f Is Nothing Then Exit Sub
-                                tm.Dispose()
-                                code(f)
-                            End Sub
-        tm.Start()
+    ''' <summary>
+    ''' Queues a step for the next modal form (not a message box) that the code under test shows: once a
+    ''' form of type T is the topmost modal one, the step runs on it from the message loop, so it may open
+    ''' further dialogs; the step closes its form. Steps run in the order they were queued. A failure
+    ''' closes the form with Cancel and is rethrown by Run.
+    ''' </summary>
+    Public Sub OnModal(Of T As Form)(ByVal code As Action(Of T))
+        Modals.Enqueue(Tuple.Create(Of Type, Action(Of Form))(GetType(T), Sub(f) code(DirectCast(f, T))))
+    End Sub
+
+    ''' <summary>Raises KeyUp on the control for each key, as a key released there would (a form with KeyPreview gets its children's keys).</summary>
+    Public Sub KeyUp(ByVal c As Control, ParamArray keys() As Keys)
+        For Each k In keys
+            GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+        Next
     End Sub
 
     ''' <summary>Processes pending window messages for the given time.</summary>
@@ -73,10 +83,26 @@ Public Module Ui
     End Sub
 
     Private Sub Watch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watch.Tick
+        Dim nextStep As Tuple(Of Type, Action(Of Form)) = Nothing
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal AndAlso f.Visible AndAlso f.GetType().Name = "MessageBoxForm" Then
+            If Not f.Modal OrElse Not f.Visible OrElse Busy.Contains(f) Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim r As DialogResult
                 Messages.Add(MessageText(f))
-                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Cancel)
+                f.DialogResult = If(Answers.TryDequeue(r), r, DialogResult.Cancel)
+            ElseIf Modals.TryPeek(nextStep) AndAlso nextStep.Item1.IsInstanceOfType(f) AndAlso Modals.TryDequeue(nextStep) Then
+                Dim code = nextStep.Item2
+                Busy.Add(f)
+                f.BeginInvoke(Sub()
+                                  Try
+                                      code(f)
+                                  Catch ex As Exception
+                                      ModalFailure = ex
+                                      f.DialogResult = DialogResult.Cancel
+                                  Finally
+                                      Busy.Remove(f)
+                                  End Try
+                              End Sub)
             End If
         Next
     End Sub
@@ -86,18 +112,19 @@ Public Module Ui
         Return If(fld Is Nothing, f.Text, CStr(fld.GetValue(f)))
     End Function
 
-    ''' <summary>Raises a control's event as Windows would, through its protected On... method (e.g. "OnKeyUp").</summary>
-    Public Sub Raise(ByVal ctrl As Control, ByVal onMethod As String, ByVal args As EventArgs)
-        ctrl.GetType().GetMethod(onMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(ctrl, {args})
-    End Sub
-
-    ''' <summary>Closes every window and forgets queued answers and messages.</summary>
+    ''' <summary>Closes every window and forgets queued answers, steps and messages.</summary>
     Public Sub Reset()
         Run(Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                     f.Dispose()
                 Next
-                Answers.Clear()
+                Dim r As DialogResult
+                Dim s As Tuple(Of Type, Action(Of Form)) = Nothing
+                While Answers.TryDequeue(r)
+                End While
+                While Modals.TryDequeue(s)
+                End While
+                Busy.Clear()
                 Messages.Clear()
             End Sub)
     End Sub
