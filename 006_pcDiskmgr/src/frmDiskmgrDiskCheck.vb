@@ -1,0 +1,3 @@
+Public Class frmDiskmgrDiskCheck
+
+End Class

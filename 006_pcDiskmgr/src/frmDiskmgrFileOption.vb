@@ -1,0 +1,3 @@
+Public Class frmDiskmgrFileOption
+
+End Class
