@@ -500,7 +500,7 @@ Partial Public Class frmMain
         If dgVolum.Rows.Count < 1 Then Return
         If dgVolum.SelectedCells.Count < 1 Then Return
 
-        idx = dgVolum.SelectedCells.Item(0).RowIndex '아이디 번호
+        idx = pVolSel '아이디 번호
         ' pDrive passes the current letter to the dialog, and on OK the new letter is read back
         ' from it. Unallocated volumes are skipped.
         pDrive = dgVolum.Rows(idx).Cells("colDriveID").Value
@@ -531,7 +531,7 @@ Partial Public Class frmMain
         If dgVolum.Rows.Count < 1 Then Return
         If dgVolum.SelectedCells.Count < 1 Then Return
 
-        idx = dgVolum.SelectedCells.Item(0).RowIndex '아이디 번호
+        idx = pVolSel '아이디 번호
         pDrive = dgVolum.Rows(idx).Cells("colDriveID").Value '볼륨 레터 정보
         ' pVolum is cleared before the dialog. On OK its value becomes the volume label and pFat
         ' becomes the file system.

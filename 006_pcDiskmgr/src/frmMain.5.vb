@@ -22,6 +22,7 @@ Partial Public Class frmMain
             r1.Cells("colVolum").Value = ""
             r1.Cells("colState").Value = "할당되지 않음"
             r1.Cells("colDriveID").Value = ""
+            r1.Cells("colSize2").Value = r1.Cells("colSize1").Value
             ' The row is hidden, not removed, so row indices stay stable while the scan below
             ' runs. It still counts as unallocated space in the merge.
             r1.Visible = False
@@ -108,6 +109,7 @@ Partial Public Class frmMain
                                 fd = "MB"
                             End If
                             dgVolum.Rows.Item(Val(ti(i))).Cells("colSize1").Value = CStr(siAll) & fd
+                            dgVolum.Rows.Item(Val(ti(i))).Cells("colSize2").Value = CStr(siAll) & fd
                             ' Entries hold increasing row indices, so deleting from the last one
                             ' backwards keeps the smaller indices valid.
                             For j = ti.Length - 1 To 0 Step -1
