@@ -8,6 +8,9 @@ Imports System.Threading
 Public Module Ui
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private ReadOnly Answers As New Queue(Of DialogResult)
+    Private ReadOnly Dialogs As New Queue(Of Action(Of Form))
+    Private Driving As Boolean
+    Private DialogFailure As Exception
     Private WithEvents Watch As System.Windows.Forms.Timer
     Private ReadOnly Worker As Thread = StartWorker()
 
@@ -41,6 +44,8 @@ Public Module Ui
                      End Sub)
             If Not done.Wait(60000) Then Throw New TimeoutException("UI code did not finish")
         End Using
+        If DialogFailure IsNot Nothing Then failure = DialogFailure
+        DialogFailure = Nothing
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -48,6 +53,14 @@ Public Module Ui
     Public Sub Answer(ParamArray results() As DialogResult)
         For Each r In results
             Answers.Enqueue(r)
+        Next
+    End Sub
+
+    ''' <summary>The next modal forms other than message boxes are handed, in order, to these actions once shown;
+    ''' an action closes its form (e.g. a button's PerformClick). What an action throws is rethrown by Run.</summary>
+    Public Sub OnDialog(ParamArray actions() As Action(Of Form))
+        For Each a In actions
+            Dialogs.Enqueue(a)
         Next
     End Sub
 
@@ -65,6 +78,16 @@ Public Module Ui
             If f.Modal AndAlso f.Visible AndAlso f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(MessageText(f))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Cancel)
+            ElseIf f.Modal AndAlso f.Visible AndAlso Not Driving AndAlso Dialogs.Count > 0 Then
+                Driving = True
+                Try
+                    Dialogs.Dequeue()(f)
+                Catch ex As Exception
+                    DialogFailure = ex
+                    f.DialogResult = DialogResult.Cancel
+                Finally
+                    Driving = False
+                End Try
             End If
         Next
     End Sub
@@ -81,6 +104,7 @@ Public Module Ui
                     f.Dispose()
                 Next
                 Answers.Clear()
+                Dialogs.Clear()
                 Messages.Clear()
             End Sub)
     End Sub
