@@ -706,7 +706,9 @@ Public Class frmProp1
         '보안
         vStr2 = ""
         ' Reselecting the first entry raises SelectedIndexChanged, which flushes the grid into the
-        ' shown entry's Tag before the tags are joined.
+        ' shown entry's Tag before the tags are joined. Selecting an entry already selected raises
+        ' nothing, so the selection is cleared first.
+        lvStep51.SelectedItems.Clear()
         lvStep51.Items(0).Selected = True
         vItemcnt = lvStep51.Items.Count
         For I = 0 To vItemcnt - 1
@@ -845,6 +847,8 @@ Public Class frmProp1
         If lvStep51.SelectedIndices.Count < 1 Then Exit Sub
 
         lvStep51.SelectedItems(0).Remove()
+        ' The removed entry was the one shown, so no entry takes the grid on the next selection.
+        vStep5index = -1
     End Sub
 
     ''' <summary>
@@ -880,7 +884,8 @@ Public Class frmProp1
             J = dgStep5.Rows.Count
 
             For I = 0 To J - 1
-                dgStep5.Rows(I).Cells(e.ColumnIndex).Value = vBlnChk
+                ' Mono raises this handler for any assignment, even of the same value.
+                If dgStep5.Rows(I).Cells(e.ColumnIndex).Value <> vBlnChk Then dgStep5.Rows(I).Cells(e.ColumnIndex).Value = vBlnChk
 
 
                 If e.ColumnIndex = 1 And vBlnChk = True Then
