@@ -37,6 +37,8 @@ Public Module Ui
                          Catch ex As Exception
                              failure = ex
                          End Try
+                         If ModalFailure IsNot Nothing Then failure = ModalFailure
+                         ModalFailure = Nothing
                          done.Set()
                      End Sub)
             If Not done.Wait(60000) Then Throw New TimeoutException("UI code did not finish")
@@ -50,6 +52,28 @@ Public Module Ui
             Answers.Enqueue(r)
         Next
     End Sub
+
+    ''' <summary>
+    ''' Call inside Run: when a modal form of type T shows, runs the code on it once (its own timer, so
+    ''' it also works inside another such code); the code closes it. A failure closes it with Cancel
+    ''' and is rethrown by Run.
+    ''' </summary>
+    Public Sub OnModal(Of T As Form)(ByVal code As Action(Of T))
+        Dim tm As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                If f Is Nothing Then Exit Sub
+                                tm.Dispose()
+                                Try
+                                    code(f)
+                                Catch ex As Exception
+                                    ModalFailure = ex
+                                    f.DialogResult = DialogResult.Cancel
+                                End Try
+                            End Sub
+        tm.Start()
+    End Sub
+    Private ModalFailure As Exception
 
     ''' <summary>Processes pending window messages for the given time.</summary>
     Public Sub Pump(Optional ByVal ms As Integer = 200)
