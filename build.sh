@@ -12,8 +12,9 @@ WINDRIVE_ROOT=$(mktemp -d)
 export WINDRIVE_ROOT
 trap 'rm -rf "$WINDRIVE_ROOT"' EXIT
 export PATH="$PWD/stubs/notepad:$PATH"
-# One runner a test assembly: Mono aborts when one runner goes on to a second assembly.
-for tests in bin/Tests.dll bin/PcSysInfoTests.dll; do
+# One runner a test assembly: Mono aborts when one runner goes on to a second assembly. The VB tools
+# find their files beside the exe only inside an app domain of bin/; the C# tests need none.
+for tests in "bin/Tests.dll -appdomains required" "bin/PcSysInfoTests.dll -appdomains denied"; do
     xvfb-run -a env LD_PRELOAD="$PWD/bin/winpath.so" \
-        mono "$PACKAGES/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" "$tests" -noshadow -parallel none "$@"
+        mono "$PACKAGES/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" $tests -noshadow -parallel none "$@"
 done

@@ -68,17 +68,19 @@ namespace pcSysInfo
 		/// <summary>The list this editor writes to.</summary>
 		protected abstract ListView Target { get; }
 
-		// The default instance is shown again for every edit, so the fields are filled on each showing.
-		protected override void OnVisibleChanged(EventArgs e)
+		protected override void OnLoad(EventArgs e)
 		{
-			base.OnVisibleChanged(e);
-			if (Visible)
-			{
-				Text = (modName.pP3Mode == 0 ? "새 " : "") + vKind + (modName.pP3Mode == 0 ? "" : " 편집");
-				txtName.Text = modName.pP3Name;
-				txtValue.Text = modName.pP3Value;
-				txtName.Focus();
-			}
+			base.OnLoad(e);
+			Text = (modName.pP3Mode == 0 ? "새 " : "") + vKind + (modName.pP3Mode == 0 ? "" : " 편집");
+			txtName.Text = modName.pP3Name;
+			txtValue.Text = modName.pP3Value;
+		}
+
+		// As the sibling dialogs do: a closed editor is disposed, so the next one loads afresh.
+		protected override void OnFormClosed(FormClosedEventArgs e)
+		{
+			base.OnFormClosed(e);
+			Dispose();
 		}
 
 		private void btnOk_Click(object sender, EventArgs e)
