@@ -51,6 +51,21 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' Runs the code once the form is shown, queued from inside its modal loop (so code that opens a
+    ''' further dialog can be answered the same way). Call on the UI thread before the form is shown.
+    ''' </summary>
+    Public Sub WhenShown(ByVal f As Form, ByVal code As Action)
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               If f.Visible Then
+                                   t.Dispose()
+                                   f.BeginInvoke(code)
+                               End If
+                           End Sub
+        t.Start()
+    End Sub
+
     ''' <summary>Processes pending window messages for the given time.</summary>
     Public Sub Pump(Optional ByVal ms As Integer = 200)
         Dim stopAt = DateTime.Now.AddMilliseconds(ms)
