@@ -1,5 +1,4 @@
 Public Class frmMain
-    Dim vSaveOk As Boolean
     ' One entry per value of regdata.txt, in file order: key, name, type, data, and the data as shipped.
     Dim vReg As New List(Of String())
 
@@ -154,7 +153,6 @@ Public Class frmMain
         vtWriter.Flush()
         vtWriter.Close()
         vtWriter = Nothing
-        vSaveOk = True
         If pExamID = pAdmin Then
             Call Process.Start("notepad.exe", pDirUserData & vSaveFile1)
         End If
