@@ -153,8 +153,8 @@ Public Class PcUserAddTests
     End Sub
 
     <Fact>
-    Public Sub ChangesAnotherAccountsPasswordAndDeletesIt()
-        WriteUserInfo(Rec(1, "Guest", "Guest", "g", "0", "0", "2", ""))
+    Public Sub CreatesAndChangesAnotherAccountsPasswordAndDeletesIt()
+        WriteUserInfo()
         Ui.Run(Sub()
                    F.mdiMain.Show()
                    Click(F.frmMain.lblMain06)
@@ -162,6 +162,12 @@ Public Class PcUserAddTests
                    F.frmStep6.lvStep6User.Items(1).Selected = True
                    Assert.True(F.frmStep7.Visible)
                    Assert.Equal("Guest 계정 사용 안 함", F.frmStep7.lblStep7Group.Text)
+                   Assert.False(F.frmStep7.lblStep701.Visible)
+                   Click(F.frmStep7.lblStep700)
+                   F.frmStep9.txtStep902.Text = "g"
+                   F.frmStep9.txtStep903.Text = "g"
+                   F.frmStep9.picStep9Next.PerformClick()
+                   Assert.Equal("암호 사용", F.frmStep7.lblStep7Pass.Text)
                    Click(F.frmStep7.lblStep701)
                    Assert.Equal("Guest", F.frmStep1.lblStep1Name.Text)
                    F.frmStep1.txtStep102.Text = "g2"

@@ -27,12 +27,15 @@ Public Class frmStep7
 
             If pdgUser(0)("Pass").ToString <> "" Then
                 Me.lblStep7Pass.Text = "암호 사용"
+                Me.lblStep700.Visible = False
+                Me.lblStep701.Visible = True
+                Me.lblStep702.Visible = True
             Else
                 Me.lblStep7Pass.Text = ""
+                Me.lblStep700.Visible = True
+                Me.lblStep701.Visible = False
+                Me.lblStep702.Visible = False
             End If
-            Me.lblStep700.Visible = (Me.lblStep7Pass.Text = "")
-            Me.lblStep701.Visible = Not Me.lblStep700.Visible
-            Me.lblStep702.Visible = Not Me.lblStep700.Visible
         End If
         pdgUser.RowFilter = ""
     End Sub
