@@ -70,7 +70,7 @@ Public Class frmPromV6
                     ' Scanning stops at the first empty entry.
                     If plist(cidx) = "" Then Exit For
                     psub = Split(plist(cidx), "|")
-                    If pIP6 = psub(1) Or pname = psub(0) Or pMac = psub(2) Then
+                    If pIP = psub(1) Or pname = psub(0) Or pMac = psub(2) Then
                         pcheck = True
                         Exit For
                     End If
