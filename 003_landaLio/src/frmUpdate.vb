@@ -175,7 +175,8 @@ ErrorM:
     Private Function IsInAppDir(ByVal vfName As String) As Boolean
         Try
             Dim vBase As String = Path.GetFullPath(My.Application.Info.DirectoryPath).TrimEnd(Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar) & Path.DirectorySeparatorChar
-            Dim vFull As String = Path.GetFullPath(My.Application.Info.DirectoryPath & "\" & vfName)
+            ' A backslash is a separator here as on Windows, also where the system's separator is "/".
+            Dim vFull As String = Path.GetFullPath((My.Application.Info.DirectoryPath & "\" & vfName).Replace("\", Path.DirectorySeparatorChar))
             Return vFull.StartsWith(vBase, StringComparison.OrdinalIgnoreCase)
         Catch
             Return False
@@ -210,12 +211,12 @@ ErrorM:
                         vfi1 = Mid(vfinfo1(j), InStrRev(vfinfo1(j), "-") + 1)
                         vfi2 = Mid(vfinfo2(i), InStrRev(vfinfo2(i), "-") + 1)
 
-                        If DateDiff(DateInterval.Day, vDay1, vDay2) > 0 Then
+                        If DateDiff(DateInterval.Day, CDate(vDay1), CDate(vDay2)) > 0 Then
                             vfDown(k) = vfName2(i)
                             k += 1
                             bDS = 1
                             Exit For
-                        ElseIf DateDiff(DateInterval.Day, vDay1, vDay2) = 0 Then
+                        ElseIf DateDiff(DateInterval.Day, CDate(vDay1), CDate(vDay2)) = 0 Then
                             If Val(vfi1) < Val(vfi2) Then
                                 vfDown(k) = vfName2(i)
                                 k += 1

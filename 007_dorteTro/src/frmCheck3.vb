@@ -195,12 +195,13 @@ JUMP:
     End Function
 
     Private Function funInFolder(ByVal vBase As String, ByVal vTarget As String) As Boolean
-        Dim vFullBase As String = Path.GetFullPath(If(String.IsNullOrEmpty(vBase), ".", vBase))
+        ' A backslash is a separator here as on Windows, also where the system's separator is "/".
+        Dim vFullBase As String = Path.GetFullPath(If(String.IsNullOrEmpty(vBase), ".", vBase).Replace("\", Path.DirectorySeparatorChar))
         If Not vFullBase.EndsWith(Path.DirectorySeparatorChar.ToString()) Then
             ' The trailing separator stops "C:\exam" from matching "C:\exam2\a.xml".
             vFullBase &= Path.DirectorySeparatorChar
         End If
-        Dim vFullTarget As String = Path.GetFullPath(vTarget)
+        Dim vFullTarget As String = Path.GetFullPath(vTarget.Replace("\", Path.DirectorySeparatorChar))
         ' Windows paths are case-insensitive, so the comparison is too.
         Return vFullTarget.StartsWith(vFullBase, StringComparison.OrdinalIgnoreCase)
     End Function

@@ -88,6 +88,7 @@ Public Class frmMain
         ' so pExTotal must not exceed the table's row count, and at most 21 buttons exist.
         vExamCount = pExTotal
         Dim MyControls(20) As Button
+        ReDim vQOK(20)
         MyControls(0) = btnQu1
         MyControls(1) = btnQu2
         MyControls(2) = btnQu3
@@ -177,6 +178,13 @@ Public Class frmMain
         picExamViewW1.Image = Nothing
         picExamViewW2.Image = Nothing
 
+        ' The question panels take the places of the full view panel (as in frmMainQ1) and of the choices panel,
+        ' in the scale the form was laid out in (panBack is 1000x750 in the designer).
+        Dim vSX As Single = panBack.Width / 1000, vSY As Single = panBack.Height / 750
+        vQuViewLocation = New Point(100 * vSX, 195 * vSY)
+        vQuViewSize = New Point(820 * vSX, 439 * vSY)
+        vQuSelLocation = New Point(27 * vSX, 160 * vSY)
+        vQuSelSize = New Point(949 * vSX, 541 * vSY)
         panExamView.Size = vQuViewSize
         panExamView.Location = vQuViewLocation
 

@@ -53,6 +53,51 @@ Public Class frmMainQDrag
 
     End Sub
 
+    ''' <summary>
+    ''' Takes the seven pictures from the exam form that opened this one, keeps their start places,
+    ''' reads the targets from pTemp and puts the pictures of a saved answer (pDrag) back in place.
+    ''' </summary>
+    Private Sub subDragSet()
+        Dim vImag() As PictureBox = {picMain, picSub1, picSub2, picSub3, picSub4, picSub5, picSub6}
+        Dim vLabel() As Label = {lblSub1, lblSub2, lblSub3, lblSub4, lblSub5, lblSub6}
+        Dim i As Integer
+        Dim vArr(), vXY() As String
+        For i = 0 To 6
+            If pKind = "SA" And pExNo <= 7 Then
+                vImag(i).Image = frmMainSA.funDragGetImage(i + 1)
+            ElseIf pKind = "VI" And pExNo <= 3 Then
+                vImag(i).Image = frmMainVI.funDragGetImage(i + 1)
+            Else
+                vImag(i).Image = frmMain.funDragGetImage(i + 1)
+            End If
+            vLocation(i) = vImag(i).Location
+        Next
+        vArr = Split(Replace(pTemp, "##", ""), ",")
+        For i = 0 To Math.Min(vArr.Length, 6) - 1
+            vXY = Split(vArr(i), "|")
+            If vXY.Length = 2 Then vAnsLoc(i) = New Point(funTwipsToPixel(Val(vXY(0)), True), funTwipsToPixel(Val(vXY(1)), False))
+        Next
+        vArr = Split(Replace(pDrag, vbCrLf, ""), ",")
+        For i = 0 To Math.Min(vArr.Length, 6) - 1
+            vXY = Split(vArr(i), "|")
+            If vXY.Length = 2 Then
+                vImag(i + 1).Location = New Point(funTwipsToPixel(Val(vXY(0)), True), funTwipsToPixel(Val(vXY(1)), False))
+                vLabel(i).Location = vImag(i + 1).Location
+            End If
+        Next
+        For i = 1 To 6
+            AddHandler vImag(i).MouseDown, AddressOf vPicSub_MouseDown
+            AddHandler vImag(i).MouseMove, AddressOf vPicSub_MouseMove
+            AddHandler vImag(i).MouseUp, AddressOf vPicSub_MouseUp
+        Next
+    End Sub
+
+    Private Sub vPicSub_MouseDown(sender As Object, e As MouseEventArgs)
+        vStepN = Val(Replace(sender.Name, "picSub", ""))
+        vMove(vStepN - 1) = True
+        vMovePoint(vStepN - 1) = e.Location
+    End Sub
+
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' This only mirrors frmMain's clock. This form keeps no elapsed time of its own.
         lblTime.Text = frmMain.lblTimerA.Text
