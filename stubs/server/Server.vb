@@ -104,8 +104,12 @@ Public Class Server
         Return ChrW(16) & String.Join(ChrW(16), lists) & ChrW(16)
     End Function
 
-    ''' <summary>One "name yyyy-mm-dd-N" line per file of update\ (N = the time of day it was written, hhmmss).</summary>
+    ''' <summary>
+    ''' One "name yyyy-mm-dd-N" line per file of update\ (N = the time of day it was written, hhmmss) between
+    ''' Chr(16), or an error between Chr(15) when the data folder has no update\.
+    ''' </summary>
     Private Function UpdateList() As String
+        If Not Directory.Exists(Path.Combine(Data, "update")) Then Return ChrW(15) & "업데이트 목록이 없습니다." & ChrW(15)
         Dim sb As New StringBuilder(ChrW(16))
         For Each f In New DirectoryInfo(Path.Combine(Data, "update")).GetFiles().OrderBy(Function(x) x.Name)
             sb.Append(f.Name.ToLowerInvariant() & " " & f.LastWriteTime.ToString("yyyy-MM-dd-HHmmss") & vbCrLf)
