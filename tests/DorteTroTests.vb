@@ -115,6 +115,22 @@ Public Class DorteTroTests
     End Sub
 
     <Fact>
+    Public Sub AMissingExamFileIsADownloadError()
+        Ui.Run(Sub()
+                   Login("홍길동", "컴퓨터소양")
+                   pFileList = "exam/none_1.zip"
+                   StandIn.ClickPic(F.frmCheckHelp.picOk)
+                   StandIn.ClickPic(F.frmCheck2.picDown)
+                   Dim until = Now.AddSeconds(20)
+                   Do While Ui.Messages.Count < 2 AndAlso Now < until
+                       Ui.Pump(100)
+                   Loop
+                   Assert.False(F.frmCheck3.Visible)
+               End Sub)
+        Assert.Equal("문제를 다운로드 중에 에러가 발생했습니다. 프로그램을 다시 시작 하십시오.", Ui.Messages.Last)
+    End Sub
+
+    <Fact>
     Public Sub AnswersAreSavedWhenMovingBetweenQuestions()
         LoadExam()
         Ui.Run(Sub()
@@ -136,6 +152,20 @@ Public Class DorteTroTests
         Assert.EndsWith(ChrW(16) & "다지선다형" & ChrW(16), q1(0))
         Assert.Equal("3&#44;5", q1(1))
         Assert.Equal("RAM&#44; ROM", File.ReadAllLines("c:\icqatest\userdata\E100_02.ans")(1))
+    End Sub
+
+    <Fact>
+    Public Sub WhenTimeRunsOutTheAnswerIsSavedAndTheExamEnds()
+        LoadExam()
+        pExTime = 1
+        Ui.Run(Sub()
+                   F.frmMain.Show()
+                   CType(F.frmMain.panAns.Controls(0), CheckBox).Checked = True
+                   Ui.Pump(2500)
+                   Assert.True(F.frmCheckAns.Visible)
+               End Sub)
+        Assert.Empty(Ui.Messages)
+        Assert.Equal("1", File.ReadAllLines("c:\icqatest\userdata\E100_01.ans")(1))
     End Sub
 
     <Fact>
