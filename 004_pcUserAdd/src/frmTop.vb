@@ -5,6 +5,8 @@
 Public Class frmTop
 
     Private Sub frmTop_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Owned by the tool's window, so it stays above it.
+        Me.Owner = mdiMain
         Me.Location = New Point(CInt(Math.Round((Screen.PrimaryScreen.Bounds.Width - Me.Width) / 2, 0)), 0)
 
         lblInfo.Text = pUserInfo(0) & "  " & pUserInfo(1)

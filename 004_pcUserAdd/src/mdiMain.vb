@@ -30,6 +30,10 @@ Public Class mdiMain
         End If
 
 
+        ' The tools centre frmMain on this window's size in their Load; Mono maximizes the window
+        ' only after this Load, so it takes the maximized size here.
+        Me.Size = Screen.PrimaryScreen.WorkingArea.Size
+
         ' frmTop is shown as a separate window. frmMain gets MdiParent before Show so it opens
         ' inside this container.
         frmTop.Show()

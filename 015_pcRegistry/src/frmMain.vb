@@ -12,9 +12,7 @@ Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim vResult As Boolean
-        ' Centered on the screen, which the maximized mdiMain fills; its own size is not yet the
-        ' maximized one while it loads.
-        Dim vPoint As Point = New Point(CInt(Math.Round((Screen.PrimaryScreen.Bounds.Width - Me.Width) / 2, 0)), CInt(Math.Round((Screen.PrimaryScreen.Bounds.Height - Me.Height) / 2, 0)))
+        Dim vPoint As Point = New Point(CInt(Math.Round((mdiMain.Width - Me.Width) / 2, 0)), CInt(Math.Round((mdiMain.Height - Me.Height) / 2, 0)))
 
         Me.MdiParent = mdiMain
         Me.Location = vPoint
