@@ -129,11 +129,6 @@ Public Module Ui
             End Sub)
     End Sub
 
-    ''' <summary>The path under WINDRIVE_ROOT that the shim gives a Windows path.</summary>
-    Public Function Real(ByVal winPath As String) As String
-        Return Environment.GetEnvironmentVariable("WINDRIVE_ROOT") & "/" & Char.ToLower(winPath(0)) & winPath.Substring(2).Replace("\", "/")
-    End Function
-
     ''' <summary>Empties c:\icqatest and writes userinfo.inf as dorteTro does: the header line, then earlier answers.</summary>
     Public Sub WriteUserInfo(ByVal header As String, ParamArray answerLines() As String)
         If Directory.Exists("c:\icqatest\") Then Directory.Delete("c:\icqatest\", True)
