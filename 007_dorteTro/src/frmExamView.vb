@@ -41,6 +41,18 @@ Public Class frmExamView
 
     End Sub
 
+    ''' <summary>
+    ''' A picture opens in full size in a window of its own (subExamViewFormClose closes such windows).
+    ''' </summary>
+    Private Sub picExamView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picExamView1.Click, picExamView2.Click
+        If IsNothing(sender.Image) Then Exit Sub
+        Dim vZoom As New frmExamViewZoom
+        vZoom.picShow.Image = sender.Image
+        vZoom.picShow.Location = New Point(0, 0)
+        vZoom.ClientSize = vZoom.picShow.Size
+        vZoom.Show(Me)
+    End Sub
+
     Private Sub subimgOpen(ByVal vpic As PictureBox, ByVal vFile As String)
         ' A missing file clears the box instead of raising an error.
         If IO.File.Exists(vFile) Then

@@ -80,7 +80,7 @@ Partial Class frmLogin
         Me.comKind.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.comKind.Font = New System.Drawing.Font("굴림", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
         Me.comKind.FormattingEnabled = True
-        Me.comKind.Items.AddRange(New Object() {"PC정비사", "네트워크관리사", "인터넷보안전문가", "컴퓨터소양", "지능형로봇", "유비쿼터스마스터", "모바일로보틱스", "스마트폰앱개발자", "스마트홈관리사", "영상정보관제사"})
+        Me.comKind.Items.AddRange(New Object() {"PC정비사", "네트워크관리사", "인터넷보안전문가", "컴퓨터소양", "지능형로봇", "유비쿼터스마스터", "모바일로보틱스", "스마트폰앱개발자", "인터넷보안관리사", "스마트홈관리사", "영상정보관제사"})
         Me.comKind.Location = New System.Drawing.Point(500, 417)
         Me.comKind.Name = "comKind"
         Me.comKind.Size = New System.Drawing.Size(182, 23)

@@ -598,9 +598,9 @@ Public Class frmMain
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        ' GetProcessesByName takes the name without ".exe". Once no process with the tool's name
+        ' funProcesses takes the name without ".exe". Once no process with the tool's name
         ' is left, the form is maximized again and polling stops.
-        Dim vCnt As Integer = Process.GetProcessesByName(vWStyle).Length
+        Dim vCnt As Integer = funProcesses(vWStyle).Length
         If vCnt < 1 Then
             Timer2.Enabled = False
             Me.WindowState = FormWindowState.Maximized
@@ -625,7 +625,7 @@ Public Class frmMain
                     vPath = My.Application.Info.DirectoryPath & "\" & vWork & ".exe"
                     If System.IO.File.Exists(vPath) Then
                         'kill
-                        MyProc = System.Diagnostics.Process.GetProcessesByName(vWStyleOld)
+                        MyProc = funProcesses(vWStyleOld)
                         vCnt = MyProc.Length
                         If vCnt > 0 Then
                             For j = 0 To vCnt - 1
@@ -811,7 +811,7 @@ Public Class frmMain
                     ' the tool having closed.
                     Timer2.Enabled = False
                     'kill
-                    MyProc = System.Diagnostics.Process.GetProcessesByName(vWStyleOld)
+                    MyProc = funProcesses(vWStyleOld)
                     vCnt = MyProc.Length
                     If vCnt > 0 Then
                         For j = 0 To vCnt - 1
@@ -823,7 +823,7 @@ Public Class frmMain
                 vPath = My.Application.Info.DirectoryPath & "\" & vWStyle & ".exe"
                 ' When the exe is missing nothing starts and Timer2 stays off.
                 If System.IO.File.Exists(vPath) = True Then
-                    System.Diagnostics.Process.Start(vPath)
+                    pToolStarted.Add(System.Diagnostics.Process.Start(vPath))
                     Timer2.Enabled = True
                 End If
 

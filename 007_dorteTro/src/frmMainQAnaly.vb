@@ -37,7 +37,12 @@ Public Class frmMainQAnaly
             txtAns.Text = ""
         End If
 
-        picExamSub.Image = frmMain.funAnalyGetImage
+        ' The picture comes from the exam form that opened this one, chosen as frmMainQCam does.
+        If pKind = "VI" And pExNo <= 3 Then
+            picExamSub.Image = frmMainVI.funAnalyGetImage
+        Else
+            picExamSub.Image = frmMain.funAnalyGetImage
+        End If
         txtExamSub.Text = DeTagCheck(pTemp)
 
         vSaveOk = False

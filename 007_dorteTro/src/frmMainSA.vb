@@ -77,6 +77,9 @@ Public Class frmMainSA
         ' The button count comes from pExTotal and not from the row count. pExTotal must not
         ' exceed the rows, because the loop reads Rows(i) for every i below it.
         vExamCount = pExTotal
+        ' This part holds the first 7 questions (frmCheckQ2 then asks for the 8th); vQOK keeps one flag a button.
+        KTotal = 7
+        ReDim vQOK(20)
         '버튼 배열 생성
         Dim btnSel(20) As System.Windows.Forms.Button
         btnSel(0) = btnQu1
@@ -138,6 +141,13 @@ Public Class frmMainSA
         picExamViewQ1.Image = Nothing
         picExamViewW1.Image = Nothing
         picExamViewW2.Image = Nothing
+        ' The question panels take the places of the full view panel (as in frmMainQ1) and of the choices panel,
+        ' in the scale the form was laid out in (panBack is 1000x750 in the designer).
+        Dim vSX As Single = panBack.Width / 1000, vSY As Single = panBack.Height / 750
+        vQuViewLocation = New Point(100 * vSX, 195 * vSY)
+        vQuViewSize = New Point(820 * vSX, 439 * vSY)
+        vQuSelLocation = New Point(27 * vSX, 160 * vSY)
+        vQuSelSize = New Point(949 * vSX, 541 * vSY)
         panExamView.Size = vQuViewSize
         panExamView.Location = vQuViewLocation
 
@@ -528,7 +538,7 @@ Public Class frmMainSA
         '그래서 별도로 확인하도록 타이머로 처리
         Dim tProc() As System.Diagnostics.Process
         Dim vCount As Integer
-        tProc = System.Diagnostics.Process.GetProcessesByName(vWStyle)
+        tProc = funProcesses(vWStyle)
         vCount = tProc.Length
         If vCount < 1 Then
             Timer2.Enabled = False
@@ -695,7 +705,7 @@ Public Class frmMainSA
                     Timer2.Enabled = False
                     Dim tProc() As System.Diagnostics.Process
                     Dim i, n As Integer
-                    tProc = System.Diagnostics.Process.GetProcessesByName(vWStyleOld)
+                    tProc = funProcesses(vWStyleOld)
                     n = tProc.Length
 
                     If n > 0 Then
@@ -709,7 +719,7 @@ Public Class frmMainSA
                 ' nothing starts and Timer2 stays off.
                 Dim vWStylePath As String = My.Application.Info.DirectoryPath & "\" & vWStyle & ".exe"
                 If File.Exists(vWStylePath) Then
-                    Process.Start(vWStylePath)
+                    pToolStarted.Add(Process.Start(vWStylePath))
                     Timer2.Enabled = True
                 End If
         End Select

@@ -83,6 +83,9 @@ Public Class frmMainVI
         ' From here on pExTotal, not the row count, decides how many question buttons appear. Rows
         ' are read by button index, so it must not exceed the number of rows.
         vExamCount = pExTotal
+        ' This part holds the first 3 questions (frmCheckQ2 then asks for the 4th); vQOK keeps one flag a button.
+        KTotal = 3
+        ReDim vQOK(20)
 
         ' A fixed set of 21 buttons; index ct is question ct + 1.
         Dim btnQuA(20) As Button
@@ -172,6 +175,13 @@ Public Class frmMainVI
         picExamViewW2.Image = Nothing
 
 
+        ' The question panels take the places of the full view panel (as in frmMainQ1) and of the choices panel,
+        ' in the scale the form was laid out in (panBack is 1000x750 in the designer).
+        Dim vSX As Single = panBack.Width / 1000, vSY As Single = panBack.Height / 750
+        vQuViewLocation = New Point(100 * vSX, 195 * vSY)
+        vQuViewSize = New Point(820 * vSX, 439 * vSY)
+        vQuSelLocation = New Point(27 * vSX, 160 * vSY)
+        vQuSelSize = New Point(949 * vSX, 541 * vSY)
         panExamView.Size = vQuViewSize
         panExamView.Location = vQuViewLocation
         panExamViewQ.Size = vQuSelSize
@@ -628,7 +638,7 @@ Public Class frmMainVI
     ''' and the form is maximized again.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        Dim pList() As Process = System.Diagnostics.Process.GetProcessesByName(vWStyle)
+        Dim pList() As Process = funProcesses(vWStyle)
         Dim nCount As Integer = pList.Length
 
         If nCount < 1 Then
@@ -831,7 +841,7 @@ Public Class frmMainVI
                 ' runs.
                 If vWStyleOld <> "" Then
                     Timer2.Enabled = False
-                    Dim vList() As Process = System.Diagnostics.Process.GetProcessesByName(vWStyleOld)
+                    Dim vList() As Process = funProcesses(vWStyleOld)
                     Dim vCount As Integer = vList.Length
 
                     If vCount > 0 Then
@@ -844,7 +854,7 @@ Public Class frmMainVI
                 ' Timer2 is switched on only when the program was started, to restore this window
                 ' after it exits.
                 If System.IO.File.Exists(vFileEXE) Then
-                    System.Diagnostics.Process.Start(vFileEXE)
+                    pToolStarted.Add(System.Diagnostics.Process.Start(vFileEXE))
                     Timer2.Enabled = True
                 End If
 

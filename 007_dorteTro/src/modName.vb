@@ -50,6 +50,7 @@ Module modName
     Public pDrag As String             '재등록여부 1이면 재등록여부 물어보는 창나오지않고, 재등록됨
 
     Public pEView As Boolean
+    Public pToolStarted As New List(Of Process)   ' the tools started for questions (funProcesses)
 
     Public pidxList As String
     Public pNumList As String
@@ -140,6 +141,19 @@ Module modName
         ms.Close()
 
         Return bAr
+    End Function
+
+    ''' <summary>
+    ''' The running copies of a tool, by its name without ".exe": those Process.GetProcessesByName finds, and those
+    ''' this program started (pToolStarted), which under Mono run in processes named after the runtime.
+    ''' </summary>
+    Public Function funProcesses(ByVal vName As String) As Process()
+        Dim vList As New List(Of Process)(Process.GetProcessesByName(vName))
+        For Each p As Process In pToolStarted
+            If p IsNot Nothing AndAlso p.StartInfo.FileName.EndsWith("\" & vName & ".exe", StringComparison.OrdinalIgnoreCase) _
+                AndAlso Not p.HasExited AndAlso Not vList.Exists(Function(q) q.Id = p.Id) Then vList.Add(p)
+        Next
+        Return vList.ToArray()
     End Function
 
     Public Sub subExamViewFormClose()
