@@ -32,7 +32,6 @@ Public Class frmStep1
         Dim strTemp As String
         Dim strTemp1 As String = Trim(txtStep102.Text)
         Dim strTemp2 As String = Trim(txtStep103.Text)
-        Dim idxTemp As Integer
 
         If strTemp1 = "" Or strTemp2 = "" Then
             strTemp = "암호를 변경할 수 없습니다."
@@ -43,24 +42,7 @@ Public Class frmStep1
             GoTo mErr
         End If
 
-        If pStepB = False Then
-            idxTemp = Val(frmMain.lblMainidx.Text)
-        Else
-            idxTemp = Val(frmStep7.lblMainidx.Text)
-        End If
-
-        pdgUser.RowFilter = "idx=" & idxTemp
-        If pdgUser.Count > 0 Then
-            pdgUser(0)("Pass") = strTemp1
-            pdgUser(0)("Edit") = 2
-        End If
-        pdgUser.RowFilter = ""
-
-        If pStepB = False Then
-            frmMain.subUserSet(idxTemp)
-        Else
-            frmStep7.subUserSet(idxTemp)
-        End If
+        subUserChange("Pass", strTemp1)
 
         Me.Close()
         Exit Sub

@@ -29,26 +29,7 @@ Public Class frmStep2
     End Sub
 
     Private Sub picStep2Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picStep2Next.Click
-        Dim idxTemp As Integer
-
-        If pStepB = False Then
-            idxTemp = Val(frmMain.lblMainidx.Text)
-        Else
-            idxTemp = Val(frmStep7.lblMainidx.Text)
-        End If
-
-        pdgUser.RowFilter = "idx=" & idxTemp
-        If pdgUser.Count > 0 Then
-            pdgUser(0)("Pass") = ""
-            pdgUser(0)("Edit") = 2
-        End If
-        pdgUser.RowFilter = ""
-
-        If pStepB = False Then
-            frmMain.subUserSet(idxTemp)
-        Else
-            frmStep7.subUserSet(idxTemp)
-        End If
+        subUserChange("Pass", "")
 
         Me.Close()
     End Sub

@@ -35,29 +35,10 @@ Public Class frmStep3
     End Sub
 
     Private Sub picStep3Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picStep3Next.Click
-        Dim idxTemp As Integer
-
         ' No picture chosen: nothing to change.
         If lvStep3Pic.SelectedIndices.Count < 1 Then Exit Sub
 
-        If pStepB = False Then
-            idxTemp = Val(frmMain.lblMainidx.Text)
-        Else
-            idxTemp = Val(frmStep7.lblMainidx.Text)
-        End If
-
-        pdgUser.RowFilter = "idx=" & idxTemp
-        If pdgUser.Count > 0 Then
-            pdgUser(0)("Pic") = lvStep3Pic.SelectedIndices(0)
-            pdgUser(0)("Edit") = 2
-        End If
-        pdgUser.RowFilter = ""
-
-        If pStepB = False Then
-            frmMain.subUserSet(idxTemp)
-        Else
-            frmStep7.subUserSet(idxTemp)
-        End If
+        subUserChange("Pic", lvStep3Pic.SelectedIndices(0))
 
         Me.Close()
     End Sub

@@ -30,31 +30,13 @@ Public Class frmStep4
 
     Private Sub picStep4Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picStep4Next.Click
         Dim strTemp1 As String = Trim(txtStep401.Text)
-        Dim idxTemp As Integer
 
         If strTemp1 = "" Then
             MsgBox("새 계정 이름을 입력하십시오.", MsgBoxStyle.Critical, "오류")
             Exit Sub
         End If
 
-        If pStepB = False Then
-            idxTemp = Val(frmMain.lblMainidx.Text)
-        Else
-            idxTemp = Val(frmStep7.lblMainidx.Text)
-        End If
-
-        pdgUser.RowFilter = "idx=" & idxTemp
-        If pdgUser.Count > 0 Then
-            pdgUser(0)("Name") = strTemp1
-            pdgUser(0)("Edit") = 2
-        End If
-        pdgUser.RowFilter = ""
-
-        If pStepB = False Then
-            frmMain.subUserSet(idxTemp)
-        Else
-            frmStep7.subUserSet(idxTemp)
-        End If
+        subUserChange("Name", strTemp1)
 
         Me.Close()
     End Sub

@@ -32,30 +32,7 @@ Public Class frmStep5
     End Sub
 
     Private Sub picStep5Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picStep5Next.Click
-        Dim idxTemp As Integer
-
-        If pStepB = False Then
-            idxTemp = Val(frmMain.lblMainidx.Text)
-        Else
-            idxTemp = Val(frmStep7.lblMainidx.Text)
-        End If
-
-        pdgUser.RowFilter = "idx=" & idxTemp
-        If pdgUser.Count > 0 Then
-            If rdoStep502.Checked = True Then
-                pdgUser(0)("Group") = "Administrator"
-            Else
-                pdgUser(0)("Group") = "표준 사용자"
-            End If
-            pdgUser(0)("Edit") = 2
-        End If
-        pdgUser.RowFilter = ""
-
-        If pStepB = False Then
-            frmMain.subUserSet(idxTemp)
-        Else
-            frmStep7.subUserSet(idxTemp)
-        End If
+        subUserChange("Group", If(rdoStep502.Checked, "Administrator", "표준 사용자"))
 
         Me.Close()
     End Sub

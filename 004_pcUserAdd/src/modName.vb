@@ -71,5 +71,32 @@ Friend Module modName
 
     Public pStepB As Boolean '단계별 시험 여부(True)
 
+    ''' <summary>
+    ''' Sets one field of the account a page works on (frmMain's, or frmStep7's when pStepB), marks the row
+    ''' changed (Edit=2) and shows it again on that screen.
+    ''' </summary>
+    Public Sub subUserChange(ByVal vField As String, ByVal vValue As Object)
+        Dim idxTemp As Integer
+
+        If pStepB = False Then
+            idxTemp = Val(frmMain.lblMainidx.Text)
+        Else
+            idxTemp = Val(frmStep7.lblMainidx.Text)
+        End If
+
+        pdgUser.RowFilter = "idx=" & idxTemp
+        If pdgUser.Count > 0 Then
+            pdgUser(0)(vField) = vValue
+            pdgUser(0)("Edit") = 2
+        End If
+        pdgUser.RowFilter = ""
+
+        If pStepB = False Then
+            frmMain.subUserSet(idxTemp)
+        Else
+            frmStep7.subUserSet(idxTemp)
+        End If
+    End Sub
+
 
 End Module
