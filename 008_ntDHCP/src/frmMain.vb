@@ -195,17 +195,8 @@ Public Class frmMain
     ''' Writes the answer file: the header line, then one record per scope row.
     ''' </summary>
     Public Function funSaveExam()
-        Dim vSaveFile As String = "", vSaveFile1 As String, vTmpWrite As String
-        Dim vGap As Integer, v As Integer
-        Dim vtWriter As System.IO.TextWriter
-
-        vSaveFile1 = pExamID & "_" & pUserInfo(3) & ".ans"
-        If System.IO.File.Exists(pDirUserData & vSaveFile1) Then
-            v = MsgBox("이전에 작성한 답안이 존재 합니다. 덮어쓰기를 하시겠습니까?" & vbCrLf & "예(새로운 파일로 덮어쓰기), 아니오(기존 답안 파일 유지)", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "저장")
-            If v = MsgBoxResult.No Then
-                Return True
-            End If
-        End If
+        Dim vSaveFile As String = ""
+        Dim vGap As Integer
 
         ' Each record is idx, Chr(16), then part, ip1 to ip4 and value1 separated by Chr(17), ending
         ' in CRLF; value1 keeps its Chr(18) between reservations.
@@ -215,20 +206,6 @@ Public Class frmMain
                 vSaveFile = Join(ary, "")
             End With
         Next
-        vSaveFile = TagCheck(vSaveFile)
-
-        Dim vHead() As String = {pUserInfo(0), Chr(16), pUserInfo(1), Chr(16), pUserInfo(2), Chr(16), pUserInfo(3), Chr(16), pUseTime, Chr(16), pExamType, Chr(16), vbCrLf}
-        vTmpWrite = Join(vHead, "")
-
-        vtWriter = New System.IO.StreamWriter(pDirUserData & vSaveFile1, False, System.Text.Encoding.UTF8)
-        vtWriter.WriteLine(vTmpWrite & vSaveFile)
-        vtWriter.Flush()
-        vtWriter.Close()
-        vtWriter = Nothing
-
-        If pExamID = pAdmin Then
-            Call Process.Start("notepad.exe", pDirUserData & vSaveFile1)
-        End If
-        Return True
+        Return funWriteAnswer(vSaveFile)
     End Function
 End Class

@@ -102,19 +102,8 @@ Public Class frmMain
     ''' it must end with a path separator.
     ''' </summary>
     Public Function funSaveExam()
-        Dim vSaveFile As String = "", vSaveFile1 As String = ""
+        Dim vSaveFile As String = ""
         Dim vCount As Integer, vGap As Integer, vCol As Integer
-        Dim vtWriter As System.IO.TextWriter
-        Dim vTmpWrite As String
-        Dim v As Integer
-
-        vSaveFile1 = pExamID & "_" & pUserInfo(3) & ".ans"
-        If System.IO.File.Exists(pDirUserData & vSaveFile1) Then
-            v = MsgBox("이전에 작성한 답안이 존재 합니다. 덮어쓰기를 하시겠습니까?" & vbCrLf & "예(새로운 파일로 덮어쓰기), 아니오(기존 답안 파일 유지)", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "저장")
-            If v = MsgBoxResult.No Then
-                Return True
-            End If
-        End If
 
         ' Each record is idx, Chr(16), then part through Set4 separated by Chr(17), ending in CRLF.
         ' funOpenExamInfo splits on Chr(17), so no field may contain that character.
@@ -128,21 +117,6 @@ Public Class frmMain
                 vSaveFile &= vbCrLf
             End With
         Next
-        vSaveFile = TagCheck(vSaveFile)
-
-        Dim vHead() As String = {pUserInfo(0), Chr(16), pUserInfo(1), Chr(16), pUserInfo(2), Chr(16), pUserInfo(3), Chr(16), pUseTime, Chr(16), pExamType, Chr(16), vbCrLf}
-        vTmpWrite = Join(vHead, "")
-
-        vtWriter = New System.IO.StreamWriter(pDirUserData & vSaveFile1, False, System.Text.Encoding.UTF8)
-        vtWriter.WriteLine(vTmpWrite & vSaveFile)
-        vtWriter.Flush()
-        vtWriter.Close()
-        vtWriter = Nothing
-
-        If pExamID = pAdmin Then
-            Call Process.Start("notepad.exe", pDirUserData & vSaveFile1)
-        End If
-
-        Return True
+        Return funWriteAnswer(vSaveFile)
     End Function
 End Class

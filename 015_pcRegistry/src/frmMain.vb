@@ -126,35 +126,14 @@ Public Class frmMain
     ''' the shipped data.
     ''' </summary>
     Public Function funSaveExam()
-        Dim vSaveFile As String = "", vSaveFile1 As String
+        Dim vSaveFile As String = ""
         Dim vGap As Integer
-        Dim vtWriter As System.IO.TextWriter
-
-        vSaveFile1 = pExamID & "_" & pUserInfo(3) & ".ans"
-        If System.IO.File.Exists(pDirUserData & vSaveFile1) Then
-            If MsgBox("이전에 작성한 답안이 존재 합니다. 덮어쓰기를 하시겠습니까?" & vbCrLf & _
-                      "예(새로운 파일로 덮어쓰기), 아니오(기존 답안 파일 유지)", vbCritical + vbQuestion + vbYesNo, "저장") = MsgBoxResult.No Then
-                Return True
-            End If
-        End If
 
         For vGap = 0 To vReg.Count - 1
             If vReg(vGap)(3) <> vReg(vGap)(4) Then
                 vSaveFile &= vGap & Chr(16) & vReg(vGap)(0) & Chr(17) & vReg(vGap)(1) & Chr(17) & vReg(vGap)(3) & vbCrLf
             End If
         Next
-        vSaveFile = TagCheck(vSaveFile)
-
-        Dim vHead() As String = {pUserInfo(0), Chr(16), pUserInfo(1), Chr(16), pUserInfo(2), Chr(16), pUserInfo(3), Chr(16), pUseTime, Chr(16), pExamType, Chr(16), vbCrLf}
-        vtWriter = New System.IO.StreamWriter(pDirUserData & vSaveFile1, False, System.Text.Encoding.UTF8)
-        vtWriter.WriteLine(Join(vHead, "") & vSaveFile)
-        vtWriter.Flush()
-        vtWriter.Close()
-        vtWriter = Nothing
-        If pExamID = pAdmin Then
-            Call Process.Start("notepad.exe", pDirUserData & vSaveFile1)
-        End If
-
-        Return True
+        Return funWriteAnswer(vSaveFile)
     End Function
 End Class

@@ -45,6 +45,31 @@ Module modName
     Public vUserView As DataView ' users and groups (UName, UGroup)
     ' pcRegistry
     Public pRow As Integer = -1  ' row of frmMain.lvEx being edited, -1 = none
+    ''' <summary>
+    ''' Writes the tool's answer, c:\icqatest\userdata\<examID>_<NN>.ans, as the sibling tools do: asks before
+    ''' overwriting an earlier answer, then writes the header line and the records (TagCheck'd) in UTF-8, and
+    ''' opens the file in Notepad for the admin exam ID.
+    ''' </summary>
+    Public Function funWriteAnswer(ByVal vRecords As String) As Boolean
+        Dim vSaveFile1 As String = pExamID & "_" & pUserInfo(3) & ".ans"
+        Dim vtWriter As System.IO.TextWriter
+
+        If System.IO.File.Exists(pDirUserData & vSaveFile1) Then
+            If MsgBox("이전에 작성한 답안이 존재 합니다. 덮어쓰기를 하시겠습니까?" & vbCrLf & "예(새로운 파일로 덮어쓰기), 아니오(기존 답안 파일 유지)", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "저장") = MsgBoxResult.No Then
+                Return True
+            End If
+        End If
+
+        Dim vHead() As String = {pUserInfo(0), Chr(16), pUserInfo(1), Chr(16), pUserInfo(2), Chr(16), pUserInfo(3), Chr(16), pUseTime, Chr(16), pExamType, Chr(16), vbCrLf}
+        vtWriter = New System.IO.StreamWriter(pDirUserData & vSaveFile1, False, System.Text.Encoding.UTF8)
+        vtWriter.WriteLine(Join(vHead, "") & TagCheck(vRecords))
+        vtWriter.Close()
+
+        If pExamID = pAdmin Then
+            Call Process.Start("notepad.exe", pDirUserData & vSaveFile1)
+        End If
+        Return True
+    End Function
     '屏蔽危险标签函数
     Public Function TagCheck(ByVal strT As String) As String
         ' Nothing compares equal to "" in VB, so Nothing also returns "".
