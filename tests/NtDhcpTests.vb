@@ -189,4 +189,31 @@ Public Class NtDhcpTests
                    Assert.Equal("10.0.0.1", t.ipStep3A1.Text)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub IpControlTakesTypedAddressesAndBackspaceGoesBack()
+        Ui.Run(Sub()
+                   Dim t = ntDNS.My.MyProject.Forms.frmTest
+                   t.Show()
+                   Dim fields = t.ipStep3A1.Controls.OfType(Of TextBox).OrderBy(Function(b) b.TabIndex).ToArray()
+                   Dim type = Sub(keys As String)
+                                  For Each c In keys
+                                      Dim box = fields.Single(Function(b) b.Focused)
+                                      Dim e As New KeyPressEventArgs(c)
+                                      GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {e})
+                                      If Not e.Handled Then box.SelectedText = c
+                                  Next
+                              End Sub
+                   For Each address In {"192.168.1.20", "10.0.0.5"}
+                       t.ipStep3A1.Text = ""
+                       fields(0).Focus()
+                       type(address)
+                       Assert.Equal(address, t.ipStep3A1.Text)
+                   Next
+                   fields(3).Text = ""
+                   type(ControlChars.Back)
+                   Assert.True(fields(2).Focused)
+                   Assert.Equal(1, fields(2).SelectionStart)
+               End Sub)
+    End Sub
 End Class

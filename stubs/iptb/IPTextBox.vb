@@ -1,7 +1,8 @@
 ' Stand-in for iptb.IPTextBox, an IP-address entry control that no package registry serves: four
 ' octet fields between dots. Text sets and returns the four fields joined by dots, a blank field kept
 ' as "" (so "192.168.0." stays recognisable as incomplete). A field takes digits only, up to 255, and
-' moves on to the next after three digits or a dot.
+' moves on to the next after three digits or a dot (a dot in a field still empty stays there); backspace in an
+' empty field goes back to the end of the previous one.
 Namespace iptb
 
     Public Class IPTextBox
@@ -48,8 +49,14 @@ Namespace iptb
         End Property
 
         Private Sub Field_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+            Dim box = CType(sender, TextBox)
             If e.KeyChar = "."c Then
-                MoveOn(CType(sender, TextBox))
+                If box.Text <> "" Then MoveOn(box)
+                e.Handled = True
+            ElseIf e.KeyChar = ControlChars.Back AndAlso box.Text = "" AndAlso box IsNot Fields(0) Then
+                Dim previous = Fields(Array.IndexOf(Fields, box) - 1)
+                previous.Focus()
+                previous.SelectionStart = previous.Text.Length
                 e.Handled = True
             ElseIf Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
                 e.Handled = True
