@@ -27,7 +27,8 @@ Public Class frmMain
     ''' <summary>
     ''' Restores the saved pages: the key is the page's index, the value its title and then its
     ''' property values in declaration order, separated by Chr(17), each given to the property's
-    ''' setter. Properties without a setter are skipped.
+    ''' setter. Properties without a setter are skipped. The record after the pages holds the
+    ''' connect-as text of 웹 사이트 추가 (frmAddWeb.lblUser).
     ''' </summary>
     Private Function funOpenExamInfo() As Boolean
         Dim vReturn As Boolean = False
@@ -35,6 +36,7 @@ Public Class frmMain
 
         Try
             For vGap = 0 To pQKey.Length - 1
+                If Val(pQKey(vGap)) = vPages.Length Then frmAddWeb.lblUser.Text = Mid(pQValue(vGap), InStr(pQValue(vGap), Chr(17)) + 1)
                 If pQKey(vGap) <> "" And pQValue(vGap) <> "" And Val(pQKey(vGap)) < vPages.Length Then
                     Dim vObj As Object = vPages(Val(pQKey(vGap)))
                     Dim vProps() As Reflection.PropertyInfo = vObj.GetType().GetProperties()
@@ -68,7 +70,8 @@ Public Class frmMain
 
     ''' <summary>
     ''' Writes the answer file: the header line, then one record per page, its index, Chr(16), its
-    ''' title and its property values in declaration order, separated by Chr(17).
+    ''' title and its property values in declaration order, separated by Chr(17); then one record
+    ''' for 웹 사이트 추가, its title and its connect-as text.
     ''' </summary>
     Public Function funSaveExam()
         Dim vSaveFile As String = ""
@@ -81,6 +84,7 @@ Public Class frmMain
             Next
             vSaveFile &= vbCrLf
         Next
+        vSaveFile &= vPages.Length & Chr(16) & frmAddWeb.Text & Chr(17) & frmAddWeb.lblUser.Text & vbCrLf
         Return funWriteAnswer(vSaveFile)
     End Function
 End Class
