@@ -59,15 +59,16 @@ Public Class LandaLioTests
 
     <Fact>
     Public Sub NewerFilesAreDownloadedAndTheListRewritten()
-        ServerFile("a.txt", #5/2/2024 10:00:00 AM#)
+        ServerFile("A.txt", #5/2/2024 10:00:00 AM#)
         ServerFile("b.txt", #5/1/2024 12:00:00 PM#)
         ServerFile("c.txt", #5/1/2024 9:00:00 AM#)
         ServerFile("d.txt", #5/1/2024 12:00:00 PM#)
         ServerFile("e.txt", #5/1/2024 12:00:00 PM#)
         LocalFiles("a.txt 2024-05-01-100000" & vbCrLf & "b.txt 2024-05-01-110000" & vbCrLf &
-                   "c.txt 2024-05-02-000000" & vbCrLf & "d.txt 2024-05-01-120000" & vbCrLf, "a.txt", "b.txt", "c.txt", "d.txt")
+                   "c.txt 2024-05-02-000000" & vbCrLf & "d.txt 2024-05-01-120000" & vbCrLf, "A.txt", "b.txt", "c.txt", "d.txt")
         RunUpdater()
-        Assert.Equal({"new", "new", "old", "old", "new"}, {"a.txt", "b.txt", "c.txt", "d.txt", "e.txt"}.Select(AddressOf Content))
+        Assert.Equal({"new", "new", "old", "old", "new"}, {"A.txt", "b.txt", "c.txt", "d.txt", "e.txt"}.Select(AddressOf Content))
+        Assert.False(File.Exists(Path.Combine(App, "a.txt")))
         Assert.Equal("a.txt 2024-05-02-100000" & vbCrLf & "b.txt 2024-05-01-120000" & vbCrLf & "c.txt 2024-05-01-090000" & vbCrLf &
                      "d.txt 2024-05-01-120000" & vbCrLf & "e.txt 2024-05-01-120000" & vbCrLf, Content("exupdate.inc"))
     End Sub

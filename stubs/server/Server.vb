@@ -80,8 +80,10 @@ Public Class Server
         End Select
         If pathPart.Contains("..") Then Return Nothing
         If pathPart.StartsWith("update/", StringComparison.OrdinalIgnoreCase) Then
-            Dim f = Path.Combine(Data, "update", pathPart.Substring(7))
-            Return If(File.Exists(f), File.ReadAllBytes(f), Nothing)
+            ' As on a Windows server, the name does not depend on case (UpdateList gives it in lower case).
+            Dim f = Directory.GetFiles(Path.Combine(Data, "update")).
+                FirstOrDefault(Function(x) String.Equals(Path.GetFileName(x), pathPart.Substring(7), StringComparison.OrdinalIgnoreCase))
+            Return If(f Is Nothing, Nothing, File.ReadAllBytes(f))
         End If
         Dim folder = Path.Combine(Data, Path.ChangeExtension(pathPart, Nothing))
         If pathPart.EndsWith(".zip", StringComparison.OrdinalIgnoreCase) AndAlso Directory.Exists(folder) Then

@@ -3,7 +3,9 @@
  * programs' Windows paths reach real folders under Linux. Each path argument of the libc calls that
  * Mono and libgdiplus make is rewritten: every '\' becomes '/', and a drive "X:" at the start of the
  * path or right after a '/' (Mono puts the working folder in front of "c:\...") becomes
- * $WINDRIVE_ROOT/x (default $HOME/.windrive). Paths without either are passed on unchanged.
+ * $WINDRIVE_ROOT/x (default $HOME/.windrive). Paths without either are passed on unchanged. As on
+ * Windows, names do not depend on case: a part of a rewritten path that does not exist with its case
+ * takes the name of the entry of its folder that matches it regardless of case; a new name stays as given.
  * mkdir creates missing parents; execve rewrites the program path and each argument that then names
  * an existing file. Mono's Process.Start drops the backslashes of arguments ("c:\a\b.txt" reaches
  * execve as "c:ab.txt"), so such an argument is matched against the folders under the drive, one
@@ -38,6 +40,8 @@ static int is_drive(const char *p, const char *s)
            (s[2] == '\0' || s[2] == '/' || s[2] == '\\');
 }
 
+static void fix_case(char *path);
+
 /* Returns p itself when nothing is to be rewritten, else the rewritten path in buf. */
 static const char *fix(const char *p, char *buf)
 {
@@ -62,6 +66,7 @@ static const char *fix(const char *p, char *buf)
     }
     for (char *c = buf; *c; c++)
         if (*c == '\\') *c = '/';
+    fix_case(buf);
     return buf;
 }
 
@@ -211,6 +216,33 @@ static int exists(const char *p)
     struct stat st;
     REAL(int, stat, const char *, struct stat *);
     return real_stat(p, &st) == 0;
+}
+
+/* Gives each part of path that does not exist with its case the name of the entry of its folder that
+ * matches it regardless of case; from the first part that matches none on, path stays as given. */
+static void fix_case(char *path)
+{
+    char dir[BUF], *name, *end, sep;
+    struct dirent *e;
+    REAL(DIR *, opendir, const char *);
+    if (exists(path)) return;
+    for (name = path; *name; name = sep ? end + 1 : end) {
+        end = strchrnul(name, '/');
+        sep = *end;
+        *end = '\0';
+        int found = *name == '\0' || exists(path);
+        if (!found) {
+            snprintf(dir, sizeof dir, "%.*s", (int)(name - path), path);
+            DIR *d = real_opendir(*dir ? dir : ".");
+            while (d && !found && (e = readdir(d)) != NULL) {
+                found = strcasecmp(e->d_name, name) == 0;
+                if (found) memcpy(name, e->d_name, end - name);
+            }
+            if (d) closedir(d);
+        }
+        *end = sep;
+        if (!found) return;
+    }
 }
 
 /* Finds the file under dir whose path, separators left out, is rest; writes it to dir. */
