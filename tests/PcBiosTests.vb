@@ -130,6 +130,8 @@ Public Class PcBiosTests
         Ui.Run(Sub()
                    Ui.KeyUp(F.frmMain, Keys.Escape)
                    Assert.True(F.frmMain.Visible)
+                   Ui.Pump()
+                   Assert.True(F.frmMain.ContainsFocus, "the main menu takes the keys again")
                    Ui.KeyUp(F.frmMain, Keys.Escape)
                    Assert.Equal("Quit Without Saving (Y/N)?", pMsg)
                    Assert.True(F.mdiMain.Timer1.Enabled)

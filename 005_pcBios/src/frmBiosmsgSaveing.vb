@@ -11,4 +11,9 @@ Public Class frmBiosmsgSaveing
         Timer1.Enabled = False
         Me.Close()
     End Sub
+
+    '-- 닫힐 때 : 메인 메뉴가 다시 키를 받도록 (frmBiosmsgExit.subOwnerFocus)
+    Private Sub frmBiosmsgSaveing_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Call frmBiosmsgExit.subOwnerFocus(Owner)
+    End Sub
 End Class
