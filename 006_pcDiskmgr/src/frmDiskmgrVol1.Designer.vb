@@ -126,7 +126,7 @@ Partial Class frmDiskmgrVol1
         '
         Me.lblSize2.Location = New System.Drawing.Point(278, 81)
         Me.lblSize2.Name = "lblSize2"
-        Me.lblSize2.Size = New System.Drawing.Size(130, 12)
+        Me.lblSize2.Size = New System.Drawing.Size(130, 14)
         Me.lblSize2.TabIndex = 10
         Me.lblSize2.Text = "0"
         '
@@ -134,7 +134,7 @@ Partial Class frmDiskmgrVol1
         '
         Me.lblSize1.Location = New System.Drawing.Point(278, 47)
         Me.lblSize1.Name = "lblSize1"
-        Me.lblSize1.Size = New System.Drawing.Size(130, 12)
+        Me.lblSize1.Size = New System.Drawing.Size(130, 14)
         Me.lblSize1.TabIndex = 9
         Me.lblSize1.Text = "0"
         '
@@ -462,7 +462,7 @@ Partial Class frmDiskmgrVol1
         '
         Me.Label11.Location = New System.Drawing.Point(14, 36)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(107, 12)
+        Me.Label11.Size = New System.Drawing.Size(107, 14)
         Me.Label11.TabIndex = 28
         Me.Label11.Text = "할당 단위 크기(&A):"
         '

@@ -954,7 +954,7 @@ Partial Class frmMainVI
         Me.lblTimerA.ForeColor = System.Drawing.Color.Green
         Me.lblTimerA.Location = New System.Drawing.Point(59, 55)
         Me.lblTimerA.Name = "lblTimerA"
-        Me.lblTimerA.Size = New System.Drawing.Size(139, 26)
+        Me.lblTimerA.Size = New System.Drawing.Size(139, 30)
         Me.lblTimerA.TabIndex = 229
         Me.lblTimerA.Text = "00:00:00"
         Me.lblTimerA.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
