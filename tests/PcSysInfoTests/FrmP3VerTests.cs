@@ -1,6 +1,8 @@
 using pcSysInfo;
 using pcSysInfo.My;
+using System.IO;
 using System.Linq;
+using System.Text;
 using System.Windows.Forms;
 using Xunit;
 
@@ -8,12 +10,56 @@ namespace PcSysInfoTests
 {
 	public class FrmP3VerTests
 	{
+		private const string Head = "홍길동\u0010E100\u0010제 1회 모의시험\u001007\u0010120\u0010pcSysInfo\u0010";
+
+		/// <summary>The candidate file as dorteTro writes it: the header (and the question), then earlier answers.</summary>
+		private static void UserInfo(params string[] answers)
+		{
+			if (Directory.Exists("c:\\icqatest\\")) Directory.Delete("c:\\icqatest\\", true);
+			Directory.CreateDirectory("c:\\icqatest\\userdata\\");
+			Directory.CreateDirectory("c:\\icqatest\\userinfo\\");
+			File.WriteAllLines("c:\\icqatest\\userinfo\\userinfo.inf", new[] { Head + "문제 내용" }.Concat(answers), new UTF8Encoding(true));
+		}
+
+		public FrmP3VerTests()
+		{
+			UserInfo();
+			Dialogs.Messages.Clear();
+		}
+
 		private static string[] Rows(ListView list) =>
 			list.Items.Cast<ListViewItem>().Select(i => i.SubItems[0].Text + "=" + i.SubItems[1].Text).ToArray();
 
 		private static void Edit<T>(string name, string value) where T : frmP3VerNew
 		{
 			Dialogs.Then<T>(f => { f.txtName.Text = name; f.txtValue.Text = value; f.btnOk.PerformClick(); });
+		}
+
+		[Fact]
+		public void TheRecordHandedBackIsShownAndTheChangedOneIsSavedOnClose()
+		{
+			UserInfo("0\u0010환경 변수\u0011A&#44;B\u00111\u0011\u0011");
+			string[] shown = null;
+			Dialogs.Run(() =>
+			{
+				Dialogs.Then<frmP3Ver>(f => { shown = Rows(f.lvVer); f.btnNew.PerformClick(); });
+				Edit<frmP3VerNew1>("C", "3");
+				Dialogs.Then<frmP3Ver>(f => f.btnOk.PerformClick());
+				MyProject.Forms.frmMain.Show();
+				MyProject.Forms.frmMain.btnP3Var.PerformClick();
+				MyProject.Forms.frmMain.Close();
+			});
+			Assert.Equal(new[] { "A,B=1" }, shown);
+			Assert.Equal(new[] { Head, "0\u0010환경 변수\u0011A&#44;B|C\u00111|3\u0011\u0011" }, File.ReadAllLines("c:\\icqatest\\userdata\\E100_07.ans"));
+		}
+
+		[Fact]
+		public void NoCandidateFileEndsTheTool()
+		{
+			File.Delete("c:\\icqatest\\userinfo\\userinfo.inf");
+			Dialogs.ThenMessage(DialogResult.OK);
+			Dialogs.Run(() => { var f = MyProject.Forms.frmMain; f.Show(); Assert.True(f.IsDisposed); });
+			Assert.Equal(new[] { "수험자 정보가 없습니다. 더이상 진행할 수 없습니다." }, Dialogs.Messages);
 		}
 
 		[Fact]
