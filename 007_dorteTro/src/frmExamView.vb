@@ -47,7 +47,8 @@ Public Class frmExamView
     Private Sub picExamView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picExamView1.Click, picExamView2.Click
         If IsNothing(sender.Image) Then Exit Sub
         Dim vZoom As New frmExamViewZoom
-        vZoom.picShow.Image = sender.Image
+        ' A copy in memory: the saved jpg has no resolution, and under Mono the AutoSize box draws such an image not at all.
+        vZoom.picShow.Image = New Bitmap(CType(sender.Image, Image))
         vZoom.picShow.Location = New Point(0, 0)
         vZoom.ClientSize = vZoom.picShow.Size
         vZoom.Show(Me)
