@@ -2,6 +2,7 @@ Imports System.IO
 
 Public Class frmMainQAnaly
     Dim vSaveOk As Boolean
+    Dim vHostTime As Label
 
     Private Sub frmMainQAnaly_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Timer1.Enabled = False
@@ -37,11 +38,13 @@ Public Class frmMainQAnaly
             txtAns.Text = ""
         End If
 
-        ' The picture comes from the exam form that opened this one, chosen as frmMainQCam does.
+        ' The picture and the clock come from the exam form that opened this one, chosen as frmMainQCam does.
         If pKind = "VI" And pExNo <= 3 Then
             picExamSub.Image = frmMainVI.funAnalyGetImage
+            vHostTime = frmMainVI.lblTimerA
         Else
             picExamSub.Image = frmMain.funAnalyGetImage
+            vHostTime = frmMain.lblTimerA
         End If
         txtExamSub.Text = DeTagCheck(pTemp)
 
@@ -96,10 +99,10 @@ Public Class frmMainQAnaly
     End Sub
 
     ''' <summary>
-    ''' Timer1 ticks every 1000 ms and copies the main form's clock text.
+    ''' Timer1 ticks every 1000 ms and copies the clock text of the exam form that opened this one.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        lblTime.Text = frmMain.lblTimerA.Text
+        lblTime.Text = vHostTime.Text
     End Sub
     Private Sub subWinClose()
         frmMain.WindowState = FormWindowState.Maximized

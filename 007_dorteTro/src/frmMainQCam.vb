@@ -211,11 +211,11 @@ Public Class frmMainQCam
 
     ''' <summary>
     ''' Shows the parent form's timer label each second instead of counting here. The parent form is
-    ''' chosen by pKind, the same way as in Load.
+    ''' chosen by pKind and pExNo, the same way as in Load.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim vsTime As String
-        If pKind = "VI" Then
+        If pKind = "VI" And pExNo <= 3 Then
             vsTime = frmMainVI.lblTimerA.Text
         Else
             vsTime = frmMain.lblTimerA.Text

@@ -15,6 +15,7 @@ Public Class frmMainQDrag
     Dim vMovePoint(5) As Point                                       '이미지 이동중 여부 / 이동 좌표 -선택 6이미지
     Dim vStepN As Integer                                           '설문문장 단계별 조회화면 -문장 번호
     Dim vDragAns As String                                          '드래그앤드롭 답안 - 출력
+    Dim vHostTime As Label
     Dim vAnsLoc(5) As Point                                         '선택 이미지 답안의 접수체크좌표
 #Region "#  메인 폼"
     Private Sub frmMainQDrag_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -54,7 +55,7 @@ Public Class frmMainQDrag
     End Sub
 
     ''' <summary>
-    ''' Takes the seven pictures from the exam form that opened this one, keeps their start places,
+    ''' Takes the seven pictures and the clock from the exam form that opened this one, keeps their start places,
     ''' reads the targets from pTemp and puts the pictures of a saved answer (pDrag) back in place.
     ''' </summary>
     Private Sub subDragSet()
@@ -65,10 +66,13 @@ Public Class frmMainQDrag
         For i = 0 To 6
             If pKind = "SA" And pExNo <= 7 Then
                 vImag(i).Image = frmMainSA.funDragGetImage(i + 1)
+                vHostTime = frmMainSA.lblTimerA
             ElseIf pKind = "VI" And pExNo <= 3 Then
                 vImag(i).Image = frmMainVI.funDragGetImage(i + 1)
+                vHostTime = frmMainVI.lblTimerA
             Else
                 vImag(i).Image = frmMain.funDragGetImage(i + 1)
+                vHostTime = frmMain.lblTimerA
             End If
             vLocation(i) = vImag(i).Location
         Next
@@ -99,8 +103,8 @@ Public Class frmMainQDrag
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' This only mirrors frmMain's clock. This form keeps no elapsed time of its own.
-        lblTime.Text = frmMain.lblTimerA.Text
+        ' This only mirrors the clock of the exam form that opened it. This form keeps no elapsed time of its own.
+        lblTime.Text = vHostTime.Text
     End Sub
 
     Private Sub picSave_Click()
