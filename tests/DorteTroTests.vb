@@ -184,15 +184,17 @@ Public Class DorteTroTests
     End Sub
 
     <Fact>
-    Public Sub EndingTheExamSendsAndEmptiesTheFolders()
+    Public Sub EndingTheExamSavesTheAnswerOnScreenThenSendsAndEmptiesTheFolders()
         LoadExam()
         Directory.CreateDirectory("c:\icqatest\exam\")
-        File.WriteAllText("c:\icqatest\userdata\E100_01.ans", "answer")
         Ui.Answer(DialogResult.Yes)
         Ui.Run(Sub()
                    F.frmMain.Show()
+                   F.frmMain.btnQu2.PerformClick()
+                   F.frmMain.txtAns.Text = "RAM"
                    F.frmMain.btnEnd.PerformClick()
                    Assert.True(F.frmCheckAns.Visible)
+                   Assert.Equal("RAM", File.ReadAllLines("c:\icqatest\userdata\E100_02.ans")(1))
                    StandIn.ClickPic(F.frmCheckAns.picSend)
                    Assert.True(F.frmCheckEnd.Visible)
                End Sub)

@@ -661,6 +661,7 @@ Public Class frmMain
     End Function
 
     Private Sub btnEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnd.Click
+        subLastSave()
         ' The child windows are closed before asking. Answering No leaves the exam running without
         ' them.
         subExamViewFormClose()
