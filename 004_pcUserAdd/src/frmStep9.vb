@@ -45,8 +45,6 @@ Public Class frmStep9
         Dim strTemp1 As String
         Dim strTemp2 As String
 
-        Dim idxTemp As Integer
-
         ' Leading and trailing spaces are trimmed before comparing and storing, so "  abc " and
         ' "abc" count as a match and "abc" is saved.
         strTemp1 = Trim(txtStep902.Text)
@@ -65,27 +63,7 @@ Public Class frmStep9
             GoTo mErr
         End If
 
-        If pStepB = False Then
-            ' Val gives 0 for non-numeric text; if no row then matches, nothing is stored, yet the
-            ' dialog still refreshes and closes without an error.
-            idxTemp = Val(frmMain.lblMainidx.Text)
-        Else
-            idxTemp = Val(frmStep7.lblMainidx.Text)
-        End If
-
-        pdgUser.RowFilter = "idx=" & CInt(idxTemp)
-        If pdgUser.Count > 0 Then
-            pdgUser.Item(0).Item("pass") = strTemp1
-            pdgUser.Item(0).Item("Edit") = 2
-        End If
-        ' The filter is cleared so the shared user view is not left narrowed to this one row.
-        pdgUser.RowFilter = ""
-
-        If pStepB = False Then
-            frmMain.subUserSet(idxTemp)
-        Else
-            frmStep7.subUserSet(idxTemp)
-        End If
+        subUserChange("Pass", strTemp1)
 
         Me.Close()
         Exit Sub

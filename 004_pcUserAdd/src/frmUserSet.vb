@@ -20,21 +20,15 @@ Public Class frmUserSet
     End Sub
 
     Private Sub picUserSetNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picUserSetNext.Click
-        Dim idxTemp As Integer = Val(frmMain.lblMainidx.Text)
         Dim vSetup As Integer
 
         For i As Integer = 0 To 3
             If CType(Me.Controls("rdoUserSet" & i), RadioButton).Checked = True Then vSetup = i
         Next
 
-        pdgUser.RowFilter = "idx=" & idxTemp
-        If pdgUser.Count > 0 Then
-            pdgUser(0)("Setup") = vSetup
-            pdgUser(0)("Edit") = 2
-        End If
-        pdgUser.RowFilter = ""
-
-        frmMain.subUserSet(idxTemp)
+        ' This dialog opens from frmMain and changes its account.
+        pStepB = False
+        subUserChange("Setup", vSetup)
         Me.Close()
     End Sub
 End Class
