@@ -9,6 +9,7 @@ Public Class Form1
             Dim pt As New Point(Me.TextBox1.Location)
             Dim pt2 As New Point
             Dim vLen As Integer = Len(Me.TextBox1.Text)
+            If vN > vLen Then vN = vLen
             If e.KeyCode = Keys.Left Then
                 If vN > 0 Then
                     vN = vN - 1
