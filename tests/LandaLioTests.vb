@@ -74,6 +74,17 @@ Public Class LandaLioTests
     End Sub
 
     <Fact>
+    Public Sub ListsOfMoreThanTwentyOneFilesAreCompared()
+        Dim names = Enumerable.Range(1, 22).Select(Function(i) "f" & i & ".txt").ToArray()
+        For Each n In names
+            ServerFile(n, If(n = "f22.txt", #5/2/2024 12:00:00 PM#, #5/1/2024 12:00:00 PM#))
+        Next
+        LocalFiles(String.Concat(names.Select(Function(n) n & " 2024-05-01-120000" & vbCrLf)), names)
+        RunUpdater()
+        Assert.Equal({"old", "new"}, {"f21.txt", "f22.txt"}.Select(AddressOf Content))
+    End Sub
+
+    <Fact>
     Public Sub AnErrorReplyStopsTheUpdateAndClosingStartsDorteTro()
         LocalFiles("a.txt 2024-05-01-100000" & vbCrLf, "a.txt")
         RunUpdater()

@@ -65,6 +65,10 @@ Public Class frmUpdate
                     vfName = Trim(Strings.Left(vSource2, InStr(vSource2, " ") - 1))
                     vfInfo = Trim(Mid(vSource2, InStr(vSource2, " ") + 1))
 
+                    If i > UBound(vfName1) Then
+                        ReDim Preserve vfName1(i)
+                        ReDim Preserve vfinfo1(i)
+                    End If
                     vfName1(i) = LCase(vfName)
                     vfinfo1(i) = LCase(vfInfo)
 
@@ -111,6 +115,7 @@ ErrorM:
         vSubD = vWebDir & "updatelist.aspx"
 
         vSource = web1.DownloadString(phttpAdd & vSubD)
+        web1.Dispose()
 
         If vSource = "" Then
             GetList = False
@@ -147,6 +152,11 @@ ErrorM:
                 vfInfo = Trim(Mid(vSource2, InStr(vSource2, " ") + 1))
 
                 If IsInAppDir(vfName) Then
+                    If i > UBound(vfName2) Then
+                        ReDim Preserve vfName2(i)
+                        ReDim Preserve vfinfo2(i)
+                        ReDim Preserve vfDown(i)
+                    End If
                     vfName2(i) = LCase(vfName)
                     vfinfo2(i) = LCase(vfInfo)
 
@@ -169,6 +179,7 @@ ErrorM:
 
         Exit Function
 ErrorM:
+        If web1 IsNot Nothing Then web1.Dispose()
         GetList = False
     End Function
 
@@ -311,6 +322,11 @@ ErrorM:
     End Sub
 
     Private Sub FileDownloadComplete(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
+        If e.Error IsNot Nothing OrElse e.Cancelled Then
+            MsgBox("알수 없는 오류가 발생 했습니다. 업데이트를 종료 합니다.", MsgBoxStyle.Exclamation, "업데이트 실패")
+            Me.Close()
+            Exit Sub
+        End If
         lstDown.Items.Add(vfDown(vPackDownN) & " file update completed")
         lstDown.SelectedIndex = lstDown.Items.Count - 1
 
