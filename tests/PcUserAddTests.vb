@@ -54,6 +54,15 @@ Public Class PcUserAddTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyFirstKeyAmongSeveralStartsWithTheDefaultAccount()
+        WriteUserInfo(ChrW(16) & "x", Rec(2, "Kim", "표준 사용자", "", "1", "3", "2", ""))
+        Ui.Run(Sub()
+                   F.mdiMain.Show()
+                   Assert.Equal("MyPC", F.frmMain.lblMainUserName.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ChangesThePassword()
         WriteUserInfo(Rec(0, "MyPC", "Administrator", "old", "1", "1", "2", ""))
         Ui.Run(Sub()

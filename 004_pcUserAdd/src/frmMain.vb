@@ -90,8 +90,8 @@ Public Class frmMain
 
         Next
 
-        ' vMaxKey keeps the length from before the default below replaces pQKey, so with no keys
-        ' at all the merge loop is skipped.
+        ' vMaxKey is taken again once the default below replaces pQKey, so the default record
+        ' is merged as well.
         vMaxKey = pQKey.Length
         vStr = ""
         If vMaxKey < 1 Then
@@ -106,6 +106,7 @@ Public Class frmMain
         If vStr <> "" Then
             pQKey = Split("0", vbCrLf)
             pQValue = Split(vStr, vbCrLf)
+            vMaxKey = pQKey.Length
         End If
         If vMaxKey > 0 Then
             For i = 0 To vMaxKey - 1
