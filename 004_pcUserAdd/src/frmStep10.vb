@@ -19,7 +19,7 @@ Public Class frmStep10
         ' Marks the account as edited only when its idx matches a row.
         If pdgUser.Count > 0 Then pdgUser(0).Item("Edit") = -1
         pdgUser.RowFilter = ""
-        pdgUser.RowFilter = "show=1"
+        pdgUser.RowFilter = "show=1 AND Edit<>-1"
         ' With no visible account, the first row of the unfiltered table is taken instead.
         If pdgUser.Count < 1 Then
             subVal = Val(pdgUser.Table.Rows(0).Item("idx").ToString)
