@@ -110,7 +110,7 @@ vErr:
         lblBios1Help.Text = vKeyhelp
         Exit Sub
 vErr:
-        Call subMainReset()
+        If pdgView IsNot Nothing Then pdgView.RowFilter = ""
     End Sub
 
     '-------------------------------------------------------
@@ -203,7 +203,7 @@ vErr:
                     vlblmenu_MouseClick(vMsgBoxLabel(vR1 - 1), Nothing)
                 End If
             ElseIf e.KeyCode = 39 Then ' →
-                If vR1 < 8 Then
+                If vR1 < 8 And vR1 + 7 <= vMenuN Then
                     vR1 = vR1 + 7
                     vlblmenu_MouseClick(vMsgBoxLabel(vR1 - 1), Nothing)
                 End If
@@ -215,7 +215,7 @@ vErr:
             ElseIf e.KeyCode = 40 Then ' ↓
                 ' Up and down run through all 14 in sequence, so down from 7 lands on 8 at the top
                 ' of the right column.
-                If vR1 < 14 Then
+                If vR1 < 14 And vR1 < vMenuN Then
                     vR1 = vR1 + 1
                     vlblmenu_MouseClick(vMsgBoxLabel(vR1 - 1), Nothing)
                 End If
@@ -281,8 +281,11 @@ vErr:
             If System.IO.File.Exists(vDiskPath & vFileName) Then
                 Dim vxmlR As XmlTextReader = New XmlTextReader(vDiskPath & vFileName)
                 vxmlR.WhitespaceHandling = WhitespaceHandling.None
-                vHardwarexml.ReadXml(vxmlR)
-                vxmlR.Close()
+                Try
+                    vHardwarexml.ReadXml(vxmlR)
+                Finally
+                    vxmlR.Close()
+                End Try
                 vxmlR = Nothing
                 '--------------------------------------------------
                 pdgView = New DataView
@@ -403,7 +406,7 @@ vErr:
             If System.IO.File.Exists(pDirUserData & vResult) Then
                 ' Answering No keeps the old answer file and also skips writing the log. The
                 ' caller still shows the saving dialog and closes the form.
-                Dim vView_Quest_N = MsgBox("이전에 작성한 답안이 존재 합니다. 덮어쓰기를 하시겠습니까?" & vbCrLf & "예(새로운 파일로 덮어쓰기), 아니오(기존 답안 파일 유지)", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "저장")
+                Dim vView_Quest_N = MsgBox("이전에 작성한 답안이 존재 합니다. 덮어쓰기를 하시겠습니까?" & vbCrLf & "예(새로운 파일로 덮어쓰기), 아니오(기존 답안 파일 유지)", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "저장")
                 If vView_Quest_N = vbNo Then '-- no
                     Return True
                 End If
