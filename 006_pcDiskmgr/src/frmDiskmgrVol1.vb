@@ -24,7 +24,7 @@ Public Class frmDiskmgrVol1
         Dim loc As Point = New Point(0 - 1, 0)
 
         Dim pans() As Panel = {panStep1, panStep2, panStep3, panStep4, panStep5}
-        For n = 0 To i - 1
+        For n = 0 To pans.Length - 1
             pans(n).Visible = False
         Next
         panStep1.Location = loc
