@@ -107,9 +107,9 @@ Partial Public Class frmMain
                 dgDisk.Rows(dgDisk.Rows.Count - 1).Cells("colDDiskType").Value = arTmp(6)
                 dgDisk.Rows(dgDisk.Rows.Count - 1).Cells("colDPType").Value = arTmp(7)
                 dgDisk.Rows(dgDisk.Rows.Count - 1).Cells("colDFile").Value = arTmp(8)
-                dgDisk.Rows(dgDisk.Rows.Count - 1).Cells("colDidx").Value = 0
+                dgDisk.Rows(dgDisk.Rows.Count - 1).Cells("colDidx").Value = vLoop
                 dgDisk.Rows(dgDisk.Rows.Count - 1).Height = 20
-                pLastID = 0 'idx 번호 0~
+                pLastID = vLoop 'idx 번호 0~
                 fCnt += 1
 
                 ' The sample volume (250GB) and the unallocated entry (750GB) add up to the 1000GB
@@ -130,11 +130,11 @@ Partial Public Class frmMain
                 dgVolum.Rows(dgVolum.Rows.Count - 1).Cells("colFlaw").Value = arTmp(10)
                 dgVolum.Rows(dgVolum.Rows.Count - 1).Cells("colOver").Value = arTmp(11)
                 dgVolum.Rows(dgVolum.Rows.Count - 1).Cells("colDisk").Value = arTmp(12)
-                ' The sample indices are 0 for the disk and 1 and 2 for the volumes, so they stay
-                ' distinct as with real records.
-                dgVolum.Rows(dgVolum.Rows.Count - 1).Cells("colidx").Value = 1
+                ' The sample indices are vLoop for the disk and vLoop + 1 and vLoop + 2 for the
+                ' volumes, so they stay distinct from real records and from each other.
+                dgVolum.Rows(dgVolum.Rows.Count - 1).Cells("colidx").Value = vLoop + 1
                 dgVolum.Rows(dgVolum.Rows.Count - 1).Height = 20
-                pLastID = 1 'idx 번호 1~
+                pLastID = vLoop + 1 'idx 번호 1~
                 If Trim(arTmp(2)) = "" Then
                     dgVolum.Rows(dgVolum.Rows.Count - 1).Visible = False
                 End If
@@ -155,9 +155,9 @@ Partial Public Class frmMain
                 dgVolum.Rows(dgVolum.Rows.Count - 1).Cells("colFlaw").Value = arTmp(10)
                 dgVolum.Rows(dgVolum.Rows.Count - 1).Cells("colOver").Value = arTmp(11)
                 dgVolum.Rows(dgVolum.Rows.Count - 1).Cells("colDisk").Value = arTmp(12)
-                dgVolum.Rows(dgVolum.Rows.Count - 1).Cells("colidx").Value = 2 '임의 번호
+                dgVolum.Rows(dgVolum.Rows.Count - 1).Cells("colidx").Value = vLoop + 2 '임의 번호
                 dgVolum.Rows(dgVolum.Rows.Count - 1).Height = 20
-                pLastID = 2 'idx 번호 1~
+                pLastID = vLoop + 2 'idx 번호 1~
                 If Trim(arTmp(2)) = "" Then
                     dgVolum.Rows(dgVolum.Rows.Count - 1).Visible = False
                 End If
@@ -406,7 +406,12 @@ Partial Public Class frmMain
                 End If
             Next
         End If
+        Dim vOldCtrs(tpanSub.Controls.Count - 1) As Control
+        tpanSub.Controls.CopyTo(vOldCtrs, 0)
         tpanSub.Controls.Clear()
+        For Each vCtrRsert In vOldCtrs
+            vCtrRsert.Dispose()
+        Next
     End Sub
 
 #Region "GraphSet & GraphReSet SubFindControl"
