@@ -107,6 +107,8 @@ Public Class frmCheck2
         Dim pVBAS, pNumArr, pTimeArr, pCountArr As String()
         Dim riCount As Integer
 
+        If web.IsBusy OrElse timDownGap.Enabled Then Exit Sub
+
 
         ' Falls back to the first item when nothing is selected.
         If comTitle.SelectedIndex < 0 Then riCount = 0 Else riCount = comTitle.SelectedIndex
@@ -129,6 +131,7 @@ Public Class frmCheck2
         pUseTime = 0
 
         pWebDir = pVBAS(riCount)
+        pWebFile = ""
 
         ' Splits the path into a directory with its trailing slash and a file name, e.g.
         ' "a\b\c.zip" gives "a/b/" and "c.zip".
@@ -140,12 +143,16 @@ Public Class frmCheck2
         End If
 
 
+        RemoveHandler web.DownloadFileCompleted, AddressOf FileDownloadComplete
+        RemoveHandler web.DownloadProgressChanged, AddressOf FileDownloadProgress
         AddHandler web.DownloadFileCompleted, AddressOf FileDownloadComplete
         AddHandler web.DownloadProgressChanged, AddressOf FileDownloadProgress
 
         barCount = 0
 
         vPackDownN = 0
+        vListDownServer.Items.Clear()
+        vListDownLocal.Items.Clear()
         Application.DoEvents()
 
         If pWebFile <> "" And pWebFile <> "nothing" Then
@@ -160,7 +167,7 @@ Public Class frmCheck2
         pbarEx.Value = 0
         For LoopCount = 0 To ifcount - 1
             barCount = barCount + 1
-            pbarEx.Maximum = barCount
+            pbarEx.Maximum = ifcount
 
             pbarEx2.Maximum = 100
             pbarEx2.Value = 0
@@ -203,8 +210,12 @@ Public Class frmCheck2
     End Sub
 
     Private Sub FileDownloadComplete(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
-        ' Counted whether or not e.Error is set. A failed download is only caught by the size
-        ' check in FormEnd.
+        ' A failed or cancelled download is not counted, so FormEnd takes its error branch.
+        If e.Error IsNot Nothing OrElse e.Cancelled Then
+            timDownGap.Enabled = False
+            FormEnd()
+            Exit Sub
+        End If
         vPackDownN = vPackDownN + 1
         timDownGap.Interval = 1000
 
