@@ -101,6 +101,7 @@ JUMP:
 
     Private Function fununzip() As Boolean
         Dim vReturn As Boolean
+        Dim xmlReader As XmlTextReader = Nothing
         On Error GoTo JUMP
 
         vReturn = False
@@ -139,8 +140,6 @@ JUMP:
                 Next
             End Using
 
-
-            Dim xmlReader As XmlTextReader
 
             Dim vDirSave As New DirectoryInfo(pExSaveExam)
             Dim vFiles() As FileInfo
@@ -191,6 +190,13 @@ JUMP:
 
         Return vReturn
 JUMP:
+        If xmlReader IsNot Nothing Then
+            xmlReader.Close()
+            xmlReader = Nothing
+            If File.Exists(pExSaveExam & vExamFile) Then
+                File.Delete(pExSaveExam & vExamFile)
+            End If
+        End If
         Return False
     End Function
 
