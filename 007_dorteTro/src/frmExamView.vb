@@ -60,15 +60,18 @@ Public Class frmExamView
 
             ' Filestream 클래스 변수 생성
             Dim fsIn As New FileStream(vFile, FileMode.Open, FileAccess.Read)
+            Try
 
-            ' 이미지를 읽어드림
-            Dim img As Image = Image.FromStream(fsIn)
+                ' 이미지를 읽어드림
+                Dim img As Image = Image.FromStream(fsIn)
 
-            ' PictureBox에 이미지 표시
-            vpic.Image = img
+                ' PictureBox에 이미지 표시
+                vpic.Image = img
 
-            ' Filestream 닫음
-            fsIn.Close()
+            Finally
+                ' Filestream 닫음
+                fsIn.Close()
+            End Try
 
         Else
 
