@@ -119,6 +119,7 @@ Public Class frmLogin
                 sRet = Mid(sRet, InStr(sRet, Chr(15)) + 1)
                 sRet = Mid(sRet, 1, InStr(sRet, Chr(15)) - 1)
                 MsgBox(sRet, MsgBoxStyle.Exclamation, "오류")
+                mClient.Dispose()
                 Exit Sub
             ElseIf InStr(sRet, Chr(16)) > 0 Then
                 sRet = Mid(sRet, InStr(sRet, Chr(16)) + 1)
@@ -152,10 +153,14 @@ Public Class frmLogin
 
             Else
                 MsgBox("로그인 하지 못하였습니다. 정보가 없습니다.", MsgBoxStyle.Exclamation, "접속 불가")
+                mClient.Dispose()
+                Exit Sub
             End If
 
         Else
             MsgBox("로그인 하지 못하였습니다. 인터넷이 연결 또는 시험 서버에 접속이 되는지 확인 하십시오. ", MsgBoxStyle.Exclamation, "접속 불가")
+            mClient.Dispose()
+            Exit Sub
         End If
 
         mClient.Dispose()
@@ -166,6 +171,7 @@ Public Class frmLogin
         Exit Sub
 
 LAbend:
+        If mClient IsNot Nothing Then mClient.Dispose()
         MsgBox("에러가 발생하여 로그인 하지 못하였습니다. ", MsgBoxStyle.Exclamation, "접속 불가")
     End Sub
 
