@@ -134,7 +134,7 @@ Public Class frmMainQ1
         pbar1.Maximum = vTick
         pbar1.Value = pbar1.Maximum
 
-        TimeConvert(vTicksA)
+        lblTimerA.Text = TimeConvert(vTicksA)
         Timer1.Enabled = True
 
     End Sub
