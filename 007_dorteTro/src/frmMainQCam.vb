@@ -87,7 +87,7 @@ Public Class frmMainQCam
                                 vTitle = vTitle & varrV(0) & "|"
                             Else
                                 vVideo1 = vVideo1 & "https://www.youtube.com/embed/" & Mid(vvv, InStr(vvv, "=") + 1) & "?autoplay=1&rel=0&modestbranding=1|"
-                                vTitle = vTitle & varrVT(i) & "|"
+                                vTitle = vTitle & If(i < varrVT.Length, varrVT(i), "") & "|"
                             End If
                         Else
                             If InStr(vvv, "@") > 0 Then
@@ -96,7 +96,7 @@ Public Class frmMainQCam
                                 vTitle = vTitle & varrV(0) & "|"
                             Else
                                 vVideo1 = vVideo1 & vvv & "|"
-                                vTitle = vTitle & varrVT(i) & "|"
+                                vTitle = vTitle & If(i < varrVT.Length, varrVT(i), "") & "|"
                             End If
                         End If
 
@@ -145,11 +145,11 @@ Public Class frmMainQCam
                     vHtml = vHtml & "   <tr><td align='center' valign='middle'>" & vbCrLf
                     vHtml = vHtml & "       <table cellpadding='0' cellspacing='0' border='0' width='500px'>" & vbCrLf
                     vHtml = vHtml & "           <tr>" & vbCrLf
-                    ' The grid always has ten cells, five per row. With more than five videos the
+                    ' The grid has at least ten cells, five in the first row. With more than five videos the
                     ' row breaks after the fifth cell and empty cells pad the rest. For example,
                     ' seven videos give buttons 0 to 6 and three empty cells. With five or fewer
                     ' there is one row and no padding.
-                    For i = 0 To 9
+                    For i = 0 To Math.Max(9, vnum - 1)
                         If i < vnum Then
                             vHtml = vHtml & "           <td width='100px;' align='center'>" & vbCrLf
                             ' Button 0 starts highlighted because the iframe already plays video
@@ -196,6 +196,9 @@ Public Class frmMainQCam
                 ' below uses whichever vnn was saved.
                 vnn = Int((1000 * Rnd()) + 1)
                 vtimage.Save(pExSaveinfo & Trim(Str(vnn)) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+            Finally
+                vtimage.Dispose()
+                vms.Dispose()
             End Try
             vHtml = vHtml + "<img id='imgsub' name='imgsub' src='file://" & pExSaveinfo & Trim(Str(vnn)) & ".jpg' />" & vbCrLf
         Else
