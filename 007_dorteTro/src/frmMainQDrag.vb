@@ -169,6 +169,7 @@ Public Class frmMainQDrag
         Else
             funTwipsToPixel = (vTwips / RatioTwip) * ExampleGraphic.DpiY
         End If
+        ExampleGraphic.Dispose()
     End Function
 
     Private Function funPixelToTwips(ByVal vPixel As Long, vHorizontal As Boolean) As Long
@@ -186,6 +187,7 @@ Public Class frmMainQDrag
         Else
             funPixelToTwips = vPixel * RatioTwip / ExampleGraphic.DpiY
         End If
+        ExampleGraphic.Dispose()
 
     End Function
 
