@@ -159,14 +159,20 @@ Public Class frmMainR
         If Not IsDBNull(dgViewQu.Table.Rows(vNo - 1).Item("colPic1")) Then
             viewImage = funBytetoImage(CType(dgViewQu.Table.Rows(vNo - 1).Item("colPic1"), Byte()))
             inStream = New MemoryStream(ImageToByteArray(viewImage))
+            viewImage.Dispose()
             viewImage = System.Drawing.Image.FromStream(inStream)
             viewImage.Save(vPicNam1, System.Drawing.Imaging.ImageFormat.Jpeg)
+            viewImage.Dispose()
+            inStream.Dispose()
         End If
         If Not IsDBNull(dgViewQu.Table.Rows(vNo - 1).Item("colPic2")) Then
             viewImage = funBytetoImage(CType(dgViewQu.Table.Rows(vNo - 1).Item("colPic2"), Byte()))
             inStream = New MemoryStream(ImageToByteArray(viewImage))
+            viewImage.Dispose()
             viewImage = System.Drawing.Image.FromStream(inStream)
             viewImage.Save(vPicNam2, System.Drawing.Imaging.ImageFormat.Jpeg)
+            viewImage.Dispose()
+            inStream.Dispose()
         End If
         Try
             ' The viewer is closed and shown again after the files are rewritten; pEView records
