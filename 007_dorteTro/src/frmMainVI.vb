@@ -69,7 +69,10 @@ Public Class frmMainVI
 
         If System.IO.File.Exists(pExSaveinfo + pExamID + "jpg") Then
             Dim fs As New System.IO.FileStream(pExSaveinfo + pExamID + "jpg", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim img As Image = Bitmap.FromStream(fs)
+            Dim img As Image
+            Using vSrc As Image = Bitmap.FromStream(fs)
+                img = New Bitmap(vSrc)
+            End Using
 
             picUserPhoto.Image = img
             fs.Close()
@@ -127,6 +130,9 @@ Public Class frmMainVI
         Dim vTempNo As Integer
         If pReStart = True Then
             vExNow = pExNo
+            For ct As Integer = 0 To KTotal - 1
+                btnQuA(ct).Enabled = True
+            Next
 
             Dim objDir As New DirectoryInfo(pExSaveUser) '//지정 경로 
             Dim objFl() As FileInfo = objDir.GetFiles("*.ans") '//모든 파일 검색.  
@@ -949,7 +955,7 @@ Public Class frmMainVI
         If vAns = "" Then Exit Sub
         If vAns = vOldAns Then Exit Sub
 
-        pUseTime = vTick
+        pUseTime = vTicksA
         Dim vTemp As String
         Dim vFile As String
         Dim vStrTotal As String
