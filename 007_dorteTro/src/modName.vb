@@ -91,13 +91,13 @@ Module modName
         Else
             ' Removed script tags are not restored, so TagCheck followed by DeTagCheck returns the
             ' text without them.
-            strT = Replace(strT, "&amp;", "&")
             strT = Replace(strT, "&#39;", "'")
             strT = Replace(strT, "&#44;", ",")
             strT = Replace(strT, "&#46;", ".")
             strT = Replace(strT, "&#34;", Chr(34))
             strT = Replace(strT, "&lt;", "<")
             strT = Replace(strT, "&gt;", ">")
+            strT = Replace(strT, "&amp;", "&")
             DeTagCheck = strT
         End If
     End Function
@@ -135,9 +135,10 @@ Module modName
         ' Drawing into a new Bitmap means the bytes are always PNG, whatever the source format.
         Dim tmpbitmap As New Bitmap(vimg)
         tmpbitmap.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
+        tmpbitmap.Dispose()
         Dim binReader As New System.IO.BinaryReader(ms)
 
-        bAr = ms.GetBuffer()
+        bAr = ms.ToArray()
         ms.Close()
 
         Return bAr
