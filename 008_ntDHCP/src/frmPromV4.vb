@@ -42,6 +42,11 @@ Public Class frmPromV4
             Exit Sub
         End If
 
+        If InStr(vsName, "|") > 0 Or InStr(txtHelp.Text, "|") > 0 Then
+            MsgBox("예약 이름 또는 설명에 '|' 문자를 사용할 수 없습니다.", MsgBoxStyle.Exclamation, "DHCP")
+            Exit Sub
+        End If
+
         If rdo1.Checked Then
             type = 0
         ElseIf rdo2.Checked Then
