@@ -29,7 +29,9 @@ Public Class frmExamView
         ' A missing file clears the picture instead of failing.
         If IO.File.Exists(vFile) Then
             fs = New IO.FileStream(vFile, IO.FileMode.Open, IO.FileAccess.Read)
-            vBmp = Image.FromStream(fs)
+            Using vTmp As Image = Image.FromStream(fs)
+                vBmp = New Bitmap(vTmp)
+            End Using
             vpic.Image = vBmp
             fs.Close()
         Else
