@@ -159,9 +159,9 @@ Public Class frmMain
             Next
         End If
 
-        ' The shown account is the first with Show=1, or the first row if none has it. At least
-        ' one row must exist.
-        pdgUser.RowFilter = "Show=1"
+        ' The shown account is the first with Show=1 that is not deleted (Edit -1), or the first row
+        ' if none is. At least one row must exist.
+        pdgUser.RowFilter = "Show=1 AND Edit<>-1"
         If pdgUser.Count < 1 Then
             vMainIdx = Val(pdgUser.Table.Rows(0)("idx").ToString)
         Else
