@@ -19,19 +19,19 @@ Friend Module modName
         Return strT
     End Function
     ''' <summary>
-    ''' Also turns "&amp;#46;" into a period, which TagCheck never writes. Removed script tags are
-    ''' not restored.
+    ''' "&amp;" is decoded last, so an entity that was literal text before TagCheck stays literal.
+    ''' Removed script tags are not restored.
     ''' </summary>
     Public Function DeTagCheck(ByVal strT As String) As String
         If strT = "" Then Return ""
 
-        strT = Replace(strT, "&amp;", "&") '엠퍼셋
         strT = Replace(strT, "&#39;", "'") '작은 따옴표
         strT = Replace(strT, "&#44;", ",") '콤머
         strT = Replace(strT, "&#46;", ".") '마침표
         strT = Replace(strT, "&#34;", """") '따옴표 
         strT = Replace(strT, "&lt;", "<") '부등호
         strT = Replace(strT, "&gt;", ">")
+        strT = Replace(strT, "&amp;", "&") '엠퍼셋
 
 
         Return strT

@@ -58,15 +58,15 @@ namespace pcSysInfo
 				.Replace("<script>", "").Replace("</script>", "").Replace("<", "&lt;").Replace(">", "&gt;");
 		}
 
-		/// <summary>Undoes TagCheck (and dorteTro's &amp;#46; for a full stop).</summary>
+		/// <summary>Undoes TagCheck (and dorteTro's &amp;#46; for a full stop); &amp;amp; last, so a literal entity stays literal.</summary>
 		public static string DeTagCheck(string strT)
 		{
 			if (string.IsNullOrEmpty(strT))
 			{
 				return "";
 			}
-			return strT.Replace("&amp;", "&").Replace("&#39;", "'").Replace("&#44;", ",").Replace("&#46;", ".")
-				.Replace("&#34;", "\"").Replace("&lt;", "<").Replace("&gt;", ">");
+			return strT.Replace("&#39;", "'").Replace("&#44;", ",").Replace("&#46;", ".")
+				.Replace("&#34;", "\"").Replace("&lt;", "<").Replace("&gt;", ">").Replace("&amp;", "&");
 		}
 	}
 }
