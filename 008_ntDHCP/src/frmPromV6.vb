@@ -46,6 +46,10 @@ Public Class frmPromV6
             MsgBox("클라이언트 이름이 잘못 되었습니다.", MsgBoxStyle.Exclamation, "DHCP")
             Exit Sub
         End If
+        If InStr(pname, "|") > 0 Or InStr(txtHelp.Text, "|") > 0 Then
+            MsgBox("예약 이름 또는 설명에 '|' 문자를 사용할 수 없습니다.", MsgBoxStyle.Exclamation, "DHCP")
+            Exit Sub
+        End If
 
         '기존 저장 여부 확인
         Dim pcheck As Boolean = False
