@@ -197,8 +197,7 @@ Public Class frmMain
         vTicksA = vTick
         pbar1.Maximum = vTick
         pbar1.Value = pbar1.Maximum
-        ' The return value is not used. The label shows its designer text until the first tick.
-        TimeConvert(vTicksA)
+        lblTimerA.Text = TimeConvert(vTicksA)
         Timer1.Enabled = True '타이머 시계 돌림
 
         vExStyleOld = ""

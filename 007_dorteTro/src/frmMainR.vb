@@ -38,7 +38,7 @@ Public Class frmMainR
         ' table 0 needs at least three rows.
         vTick = T0 * 60
         vTicksA = vTick
-        Call TimeConvert(vTicksA)
+        lblTime.Text = TimeConvert(vTicksA)
         subChangeNum(1)
         Timer1.Enabled = True
     End Sub

@@ -159,7 +159,7 @@ Public Class frmMainSA
         vTicksA = vTick
         pbar1.Maximum = vTick
         pbar1.Value = pbar1.Maximum
-        TimeConvert(vTicksA)
+        lblTimerA.Text = TimeConvert(vTicksA)
         Timer1.Enabled = True
         vExStyleOld = ""
         vOldAns = ""

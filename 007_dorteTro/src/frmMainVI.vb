@@ -199,8 +199,7 @@ Public Class frmMainVI
         vTicksA = vTick
         pbar1.Maximum = vTick
         pbar1.Value = pbar1.Maximum
-        ' The returned text is not used here; the label shows the time from the first tick.
-        Call TimeConvert(vTicksA)
+        lblTimerA.Text = TimeConvert(vTicksA)
         Timer1.Enabled = True
 
         vExStyleOld = ""
