@@ -63,7 +63,10 @@ Public Class frmExamView
             Try
 
                 ' 이미지를 읽어드림
-                Dim img As Image = Image.FromStream(fsIn)
+                Dim img As Image
+                Using vSrc As Image = Image.FromStream(fsIn)
+                    img = New Bitmap(vSrc)
+                End Using
 
                 ' PictureBox에 이미지 표시
                 vpic.Image = img

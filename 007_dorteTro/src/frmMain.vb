@@ -76,7 +76,10 @@ Public Class frmMain
             ' The photo is looked up as pExSaveinfo, the exam ID and "jpg", with no dot added
             ' here.
             Dim fs As New System.IO.FileStream(vFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Dim dimg As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+            Dim dimg As System.Drawing.Image
+            Using vSrc As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                dimg = New Bitmap(vSrc)
+            End Using
             picUserPhoto.Image = dimg
             fs.Close()
             vPhotoB = True
@@ -517,7 +520,10 @@ Public Class frmMain
 
         If System.IO.File.Exists(vFile) Then
             Dim fs As New System.IO.FileStream(vFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Dim dimg As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+            Dim dimg As System.Drawing.Image
+            Using vSrc As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                dimg = New Bitmap(vSrc)
+            End Using
             vpic.Image = dimg
             fs.Close()
         Else

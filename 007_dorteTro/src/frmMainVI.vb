@@ -555,7 +555,10 @@ Public Class frmMainVI
     Private Sub subimgOpen(ByVal vpic As PictureBox, ByVal vFile As String)
         If System.IO.File.Exists(vFile) Then
             Dim fs As New System.IO.FileStream(vFile, IO.FileMode.Open, IO.FileAccess.Read)
-            Dim img As Image = Bitmap.FromStream(fs)
+            Dim img As Image
+            Using vSrc As Image = Bitmap.FromStream(fs)
+                img = New Bitmap(vSrc)
+            End Using
 
             vpic.Image = img
             fs.Close()
