@@ -90,8 +90,8 @@ Public Class frmMain
 
         Next
 
-        ' vMaxKey keeps the length from before the default below replaces pQKey, so with no keys
-        ' at all the merge loop is skipped.
+        ' vMaxKey is taken again once the default below replaces pQKey, so the default record
+        ' is merged as well.
         vMaxKey = pQKey.Length
         vStr = ""
         If vMaxKey < 1 Then
@@ -106,6 +106,7 @@ Public Class frmMain
         If vStr <> "" Then
             pQKey = Split("0", vbCrLf)
             pQValue = Split(vStr, vbCrLf)
+            vMaxKey = pQKey.Length
         End If
         If vMaxKey > 0 Then
             For i = 0 To vMaxKey - 1
@@ -158,9 +159,9 @@ Public Class frmMain
             Next
         End If
 
-        ' The shown account is the first with Show=1, or the first row if none has it. At least
-        ' one row must exist.
-        pdgUser.RowFilter = "Show=1"
+        ' The shown account is the first with Show=1 that is not deleted (Edit -1), or the first row
+        ' if none is. At least one row must exist.
+        pdgUser.RowFilter = "Show=1 AND Edit<>-1"
         If pdgUser.Count < 1 Then
             vMainIdx = Val(pdgUser.Table.Rows(0)("idx").ToString)
         Else

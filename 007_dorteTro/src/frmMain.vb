@@ -76,7 +76,10 @@ Public Class frmMain
             ' The photo is looked up as pExSaveinfo, the exam ID and "jpg", with no dot added
             ' here.
             Dim fs As New System.IO.FileStream(vFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Dim dimg As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+            Dim dimg As System.Drawing.Image
+            Using vSrc As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                dimg = New Bitmap(vSrc)
+            End Using
             picUserPhoto.Image = dimg
             fs.Close()
             vPhotoB = True
@@ -197,8 +200,7 @@ Public Class frmMain
         vTicksA = vTick
         pbar1.Maximum = vTick
         pbar1.Value = pbar1.Maximum
-        ' The return value is not used. The label shows its designer text until the first tick.
-        TimeConvert(vTicksA)
+        lblTimerA.Text = TimeConvert(vTicksA)
         Timer1.Enabled = True '타이머 시계 돌림
 
         vExStyleOld = ""
@@ -518,7 +520,10 @@ Public Class frmMain
 
         If System.IO.File.Exists(vFile) Then
             Dim fs As New System.IO.FileStream(vFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Dim dimg As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+            Dim dimg As System.Drawing.Image
+            Using vSrc As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                dimg = New Bitmap(vSrc)
+            End Using
             vpic.Image = dimg
             fs.Close()
         Else
