@@ -189,30 +189,30 @@ vErr:
         On Error GoTo vErr
 
         '-- enter 키
-        If e.KeyCode = 13 Or e.KeyCode = 37 Or e.KeyCode = 39 Or e.KeyCode = 38 Or e.KeyCode = 40 Then
+        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then
             Dim vMsgBoxLabel() As Label = {lblBios101, lblBios102, lblBios103, lblBios104, lblBios105, _
                                            lblBios106, lblBios107, lblBios108, lblBios109, lblBios110, _
                                            lblBios111, lblBios112, lblBios113, lblBios114}
-            If e.KeyCode = 13 Then ' enter
+            If e.KeyCode = Keys.Enter Then ' enter
                 vlblmenu_MouseDoubleClick(vMsgBoxLabel(vR1 - 1), Nothing)
-            ElseIf e.KeyCode = 37 Then ' ←
+            ElseIf e.KeyCode = Keys.Left Then ' ←
                 ' The menu is two columns of seven: 1-7 on the left, 8-14 on the right. Left and
                 ' right move by 7, e.g. 3 → 10 and 10 → 3.
                 If vR1 > 7 Then
                     vR1 = vR1 - 7
                     vlblmenu_MouseClick(vMsgBoxLabel(vR1 - 1), Nothing)
                 End If
-            ElseIf e.KeyCode = 39 Then ' →
+            ElseIf e.KeyCode = Keys.Right Then ' →
                 If vR1 < 8 And vR1 + 7 <= vMenuN Then
                     vR1 = vR1 + 7
                     vlblmenu_MouseClick(vMsgBoxLabel(vR1 - 1), Nothing)
                 End If
-            ElseIf e.KeyCode = 38 Then ' ↑
+            ElseIf e.KeyCode = Keys.Up Then ' ↑
                 If vR1 > 1 Then
                     vR1 = vR1 - 1
                     vlblmenu_MouseClick(vMsgBoxLabel(vR1 - 1), Nothing)
                 End If
-            ElseIf e.KeyCode = 40 Then ' ↓
+            ElseIf e.KeyCode = Keys.Down Then ' ↓
                 ' Up and down run through all 14 in sequence, so down from 7 lands on 8 at the top
                 ' of the right column.
                 If vR1 < 14 And vR1 < vMenuN Then
@@ -220,9 +220,9 @@ vErr:
                     vlblmenu_MouseClick(vMsgBoxLabel(vR1 - 1), Nothing)
                 End If
             End If ' 화살표 끝 
-        ElseIf e.KeyCode = 27 Then ' ESC
+        ElseIf e.KeyCode = Keys.Escape Then ' ESC
             Call subMenuEnter(14)
-        ElseIf e.KeyCode = 121 Then ' F10
+        ElseIf e.KeyCode = Keys.F10 Then ' F10
             Call subMenuEnter(13)
         End If
         Exit Sub
