@@ -232,8 +232,8 @@ Public Class frmMain
         If System.IO.File.Exists(pDirUserData & vFile) = True Then
             Dim msgT As MsgBoxResult = MsgBox("이전에 작성한 답안이 존재 합니다. 덮어쓰기를 하시겠습니까?" & vbCrLf & "예(새로운 파일로 덮어쓰기), 아니오(기존 답안 파일 유지)", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, "저장")
 
-            ' 7 is MsgBoxResult.No. The existing answer file is kept and nothing is written.
-            If msgT = 7 Then
+            ' No keeps the existing answer file, and nothing is written.
+            If msgT = MsgBoxResult.No Then
                 Return True
             End If
         End If

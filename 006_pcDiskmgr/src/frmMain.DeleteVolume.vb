@@ -9,8 +9,8 @@ Partial Public Class frmMain
         Dim strMsg As String = "이 볼륨을 삭제하면 이 볼륨에 있는 데이터가 모두 지워지니다. 삭제 하기 전에 보관할 데이터를 백업하십시오. 계속 하시겠습니까?"
         Dim msgResult As Integer
         msgResult = MsgBox(strMsg, MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "단순 볼륨 삭제")
-        ' A result of 1 is OK; Cancel or closing the box leaves every row unchanged.
-        If msgResult = 1 Then
+        ' Cancel or closing the box leaves every row unchanged.
+        If msgResult = vbOK Then
             Dim i As Integer, j As Integer, i1 As Integer, ti() As String
             Dim th As String
             Dim bSet() As Boolean

@@ -40,8 +40,8 @@ Public Class frmCheck3
         Dim vDR As Integer
         vDR = MsgBox("프로그램을 종료 합니다. 정말 종료 하시겠습니까?", MsgBoxStyle.YesNo Or _
                      MsgBoxStyle.Critical Or MsgBoxStyle.Question, "종료")
-        ' 6 is the Yes result; End stops the program at once.
-        If vDR = 6 Then
+        ' End stops the program at once.
+        If vDR = vbYes Then
             End
         End If
     End Sub

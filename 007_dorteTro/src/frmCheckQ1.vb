@@ -55,8 +55,8 @@ Public Class frmCheckQ1
         ' 메세지 박스 출력
         IntRes = MsgBox("프로그램을 종료 합니다. 정말 종료 하시겠습니까?", BTN_TYPE, DLG_TITLE)
 
-        ' 6 is the Yes result; End stops the process at once, and forms get no closing events.
-        If IntRes = 6 Then
+        ' End stops the process at once, and forms get no closing events.
+        If IntRes = vbYes Then
             End
         End If
     End Sub

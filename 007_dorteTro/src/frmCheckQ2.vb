@@ -76,8 +76,8 @@ Public Class frmCheckQ2
         ' 메세지 박스 출력
         IntRes = MsgBox("프로그램을 종료 합니다. 정말 종료 하시겠습니까?", BTN_TYPE, DLG_TITLE)
 
-        ' 6 is Yes; End exits at once and skips normal form closing.
-        If IntRes = 6 Then
+        ' End exits at once and skips normal form closing.
+        If IntRes = vbYes Then
             End
         End If
     End Sub

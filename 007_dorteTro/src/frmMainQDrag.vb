@@ -127,8 +127,8 @@ Public Class frmMainQDrag
             & "예(새로운 파일로 덮어쓰기), 아니오(기존 답안 파일 유지)"  ' Define message.
             msgTitle = "저장"   ' Define title.
             response = MsgBox(msg, MsgBoxStyle.YesNo + MsgBoxStyle.Exclamation, msgTitle) ' Display message.
-            ' 7 is No: the old file stays and vSaveOk stays False.
-            If response = 7 Then
+            ' No keeps the old file, and vSaveOk stays False.
+            If response = vbNo Then
                 Exit Sub
             End If
         End If
@@ -343,8 +343,7 @@ Public Class frmMainQDrag
         Else '답안 미저장 경우 메세지 출력후 닫는다
             Dim vmsg As String = "답안을 저장하지 않았습니다. 정말로 닫으시겠습니까?"
             Dim vSel As Integer = MsgBox(vmsg, MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "문제 닫기")
-            ' 6 is Yes.
-            If vSel = 6 Then
+            If vSel = vbYes Then
                 subWinClose()
             End If
         End If

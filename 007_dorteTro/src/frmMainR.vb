@@ -249,9 +249,9 @@ Public Class frmMainR
         Dim myMsg As Integer
         ' The viewer is closed before the prompt, even if the examinee answers No.
         Call subExamViewFormClose()
-        myMsg = MsgBox("라우터 문제를 종료 합니다. 라우터 문제를 종료 하기 전에 라우터 애뮬레이터를 먼저 종료 하십시오." & vbCrLf & "라우터 문제를 종료 후에는 다시 이 문제를 실행 할 수 없습니다. 다음 문제로 이동하여 시험을 계속 진행 하시겠습니까?", CType(MsgBoxStyle.Information + MsgBoxStyle.YesNo, MsgBoxStyle), "라우터 종료")
-        ' 6 is the Yes result; any other answer leaves the question open.
-        If myMsg = 6 Then
+        myMsg = MsgBox("라우터 문제를 종료 합니다. 라우터 문제를 종료 하기 전에 라우터 애뮬레이터를 먼저 종료 하십시오." & vbCrLf & "라우터 문제를 종료 후에는 다시 이 문제를 실행 할 수 없습니다. 다음 문제로 이동하여 시험을 계속 진행 하시겠습니까?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "라우터 종료")
+        ' Any other answer than Yes leaves the question open.
+        If myMsg = vbYes Then
             Call subExamClose()
         End If
     End Sub

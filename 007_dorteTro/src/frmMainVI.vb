@@ -684,9 +684,9 @@ Public Class frmMainVI
         Call subExamViewFormClose()
         Dim vAnswer As Integer
         vAnswer = MsgBox("첫 번째 파트를 종료 합니다. 파트 종료 후에는 다시 이 문제를 실행 할 수 없습니다. 다음 파트로 이동하여 시험을 계속 진행 하시겠습니까?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, "파트 종료")
-        ' 6 is the Yes result of MsgBox. The answer is saved and task windows closed before
+        ' The answer is saved and task windows closed before
         ' asking, so both happen even when the candidate chooses No.
-        If vAnswer = 6 Then
+        If vAnswer = vbYes Then
             Call subExamClose()
         End If
     End Sub
