@@ -406,7 +406,7 @@ vErr:
             If System.IO.File.Exists(pDirUserData & vResult) Then
                 ' Answering No keeps the old answer file and also skips writing the log. The
                 ' caller still shows the saving dialog and closes the form.
-                Dim vView_Quest_N = MsgBox("이전에 작성한 답안이 존재 합니다. 덮어쓰기를 하시겠습니까?" & vbCrLf & "예(새로운 파일로 덮어쓰기), 아니오(기존 답안 파일 유지)", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "저장")
+                Dim vView_Quest_N = MsgBox("이전에 작성한 답안이 존재 합니다. 덮어쓰기를 하시겠습니까?" & vbCrLf & "예(새로운 파일로 덮어쓰기), 아니오(기존 답안 파일 유지)", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "저장")
                 If vView_Quest_N = vbNo Then '-- no
                     Return True
                 End If
