@@ -109,6 +109,7 @@ Public Class frmLogin
 
         Dim mClient As New System.Net.WebClient
         sRet = mClient.DownloadString(phttpAdd & sStr)
+        mClient.Dispose()
 
         If sRet <> "" Then
 
@@ -119,7 +120,6 @@ Public Class frmLogin
                 sRet = Mid(sRet, InStr(sRet, Chr(15)) + 1)
                 sRet = Mid(sRet, 1, InStr(sRet, Chr(15)) - 1)
                 MsgBox(sRet, MsgBoxStyle.Exclamation, "오류")
-                mClient.Dispose()
                 Exit Sub
             ElseIf InStr(sRet, Chr(16)) > 0 Then
                 sRet = Mid(sRet, InStr(sRet, Chr(16)) + 1)
@@ -153,17 +153,14 @@ Public Class frmLogin
 
             Else
                 MsgBox("로그인 하지 못하였습니다. 정보가 없습니다.", MsgBoxStyle.Exclamation, "접속 불가")
-                mClient.Dispose()
                 Exit Sub
             End If
 
         Else
             MsgBox("로그인 하지 못하였습니다. 인터넷이 연결 또는 시험 서버에 접속이 되는지 확인 하십시오. ", MsgBoxStyle.Exclamation, "접속 불가")
-            mClient.Dispose()
             Exit Sub
         End If
 
-        mClient.Dispose()
         mClient = Nothing
 
         frmCheckHelp.Show()
