@@ -63,10 +63,7 @@ Public Class frmExamView
             Try
 
                 ' 이미지를 읽어드림
-                Dim img As Image
-                Using vSrc As Image = Image.FromStream(fsIn)
-                    img = New Bitmap(vSrc)
-                End Using
+                Dim img As Image = funStreamToImage(fsIn)
 
                 ' PictureBox에 이미지 표시
                 vpic.Image = img

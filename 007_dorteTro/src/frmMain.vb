@@ -76,10 +76,7 @@ Public Class frmMain
             ' The photo is looked up as pExSaveinfo, the exam ID and "jpg", with no dot added
             ' here.
             Dim fs As New System.IO.FileStream(vFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Dim dimg As System.Drawing.Image
-            Using vSrc As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
-                dimg = New Bitmap(vSrc)
-            End Using
+            Dim dimg As System.Drawing.Image = funStreamToImage(fs)
             picUserPhoto.Image = dimg
             fs.Close()
             vPhotoB = True
@@ -520,10 +517,7 @@ Public Class frmMain
 
         If System.IO.File.Exists(vFile) Then
             Dim fs As New System.IO.FileStream(vFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Dim dimg As System.Drawing.Image
-            Using vSrc As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
-                dimg = New Bitmap(vSrc)
-            End Using
+            Dim dimg As System.Drawing.Image = funStreamToImage(fs)
             vpic.Image = dimg
             fs.Close()
         Else

@@ -57,10 +57,7 @@ Public Class frmMainQ1
 
         If File.Exists(pExSaveinfo & pExamID & "jpg") Then
             Dim filestream As IO.FileStream = New IO.FileStream(pExSaveinfo & pExamID & "jpg", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim bmp As System.Drawing.Image
-            Using vSrc As System.Drawing.Image = System.Drawing.Bitmap.FromStream(filestream)
-                bmp = New Bitmap(vSrc)
-            End Using
+            Dim bmp As System.Drawing.Image = funStreamToImage(filestream)
             picUserPhoto.Image = bmp
             filestream.Close()
             vPhotoB = True
@@ -183,10 +180,7 @@ Public Class frmMainQ1
     Private Sub subimgOpen(ByVal vpic As PictureBox, ByVal vFile As String)
         If File.Exists(vFile) Then
             Dim filestream As IO.FileStream = New IO.FileStream(vFile, IO.FileMode.Open, IO.FileAccess.Read)
-            Dim bmp As System.Drawing.Image
-            Using vSrc As System.Drawing.Image = System.Drawing.Bitmap.FromStream(filestream)
-                bmp = New Bitmap(vSrc)
-            End Using
+            Dim bmp As System.Drawing.Image = funStreamToImage(filestream)
             vpic.Image = bmp
             filestream.Close()
         Else

@@ -66,10 +66,7 @@ Public Class frmMainSA
         ' The photo path is the ID with "jpg" appended directly, with no dot added.
         If File.Exists(pExSaveinfo & pExamID & "jpg") Then
             Dim Fs As System.IO.FileStream = New FileStream(pExSaveinfo & pExamID & "jpg", FileMode.Open, FileAccess.Read)
-            Dim vTempImg As Image
-            Using vSrc As Image = Image.FromStream(Fs)
-                vTempImg = New Bitmap(vSrc)
-            End Using
+            Dim vTempImg As Image = funStreamToImage(Fs)
             picUserPhoto.Image = vTempImg
             Fs.Close()
             vPhotoB = True
@@ -460,10 +457,7 @@ Public Class frmMainSA
     Private Sub subimgOpen(ByVal vpic As PictureBox, ByVal vFile As String)
         If File.Exists(vFile) Then
             Dim Fs As System.IO.FileStream = New FileStream(vFile, FileMode.Open, FileAccess.Read)
-            Dim vTempImg As Image
-            Using vSrc As Image = Image.FromStream(Fs)
-                vTempImg = New Bitmap(vSrc)
-            End Using
+            Dim vTempImg As Image = funStreamToImage(Fs)
             vpic.Image = vTempImg
             Fs.Close()
         Else

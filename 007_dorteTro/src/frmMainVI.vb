@@ -69,10 +69,7 @@ Public Class frmMainVI
 
         If System.IO.File.Exists(pExSaveinfo + pExamID + "jpg") Then
             Dim fs As New System.IO.FileStream(pExSaveinfo + pExamID + "jpg", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim img As Image
-            Using vSrc As Image = Bitmap.FromStream(fs)
-                img = New Bitmap(vSrc)
-            End Using
+            Dim img As Image = funStreamToImage(fs)
 
             picUserPhoto.Image = img
             fs.Close()
@@ -555,10 +552,7 @@ Public Class frmMainVI
     Private Sub subimgOpen(ByVal vpic As PictureBox, ByVal vFile As String)
         If System.IO.File.Exists(vFile) Then
             Dim fs As New System.IO.FileStream(vFile, IO.FileMode.Open, IO.FileAccess.Read)
-            Dim img As Image
-            Using vSrc As Image = Bitmap.FromStream(fs)
-                img = New Bitmap(vSrc)
-            End Using
+            Dim img As Image = funStreamToImage(fs)
 
             vpic.Image = img
             fs.Close()

@@ -113,6 +113,16 @@ Module modName
         Return (mm / 25.4F) * g.DpiY
     End Function
 
+    ''' <summary>
+    ''' A copy of the picture in the stream, which stays usable after the stream is closed (an image read
+    ''' with FromStream needs its stream for as long as it is used).
+    ''' </summary>
+    Public Function funStreamToImage(ByVal vStream As System.IO.Stream) As System.Drawing.Image
+        Using vSrc As System.Drawing.Image = System.Drawing.Image.FromStream(vStream)
+            Return New System.Drawing.Bitmap(vSrc)
+        End Using
+    End Function
+
     Public Function funBytetoImage(ByVal vByte() As Byte) As System.Drawing.Image
         Try
             Dim vMem As New System.IO.MemoryStream(vByte)
