@@ -84,7 +84,7 @@ Public Class NtTerminalTests
 
     <Fact>
     Public Sub SavesOnCloseAndRestoresIntoTheDialog()
-        Dim values = String.Join(ChrW(17), {"RD 세션 호스트 구성: SRV", "", "RDP-Tcp", "Microsoft RDP 7.1|RDP-Tcp|tcp|원격 관리|SSL(TLS 1.0)|높음|1", "0|||||0", "0|0|0|0|0|1|0", "1||", "0|1|0", "1|1|4|0|0|0|0|0|1|1|0|0", "0|0|0", "Administrator|1,1,1,0|0,0,0,0" & ChrW(18) & "Guest|0,0,1,0|0,1,0,0", "", "", "", ""})
+        Dim values = String.Join(ChrW(17), {"RD 세션 호스트 구성: SRV", "", "RDP-Tcp", "Microsoft RDP 7.1|RDP-Tcp|tcp|원격 관리|SSL(TLS 1.0)|높음|1", "0|||||0", "0|0|0|0|0|1|0", "1||", "0|1|0", "1|1|4|0|0|0|0|0|1|1|0|0", "0|0|0", "Administrator|0,1,1,0|0,0,0,1" & ChrW(18) & "Guest|0,0,1,0|0,1,0,0", "", "", "", ""})
         Dim record = ntTerminal.modName.TagCheck("0" & ChrW(16) & values)
         Ui.WriteUserInfo(Ui.Header("E100", "07", "ntTerminal"), record)
         Ui.Run(Sub()
@@ -93,6 +93,8 @@ Public Class NtTerminalTests
                                   Assert.Equal("SSL(TLS 1.0)", p.comP14.SelectedItem)
                                   Assert.True(p.chkP16.Checked)
                                   Assert.Equal({"Administrator", "Guest"}, p.lvStep51.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                                  ' The first stored entry is shown with its own flags, not those of the default list's first.
+                                  Assert.Equal({False, True, True, False}, p.dgStep5.Rows.Cast(Of DataGridViewRow).Select(Function(r) CBool(r.Cells(1).Value)))
                                   p.txtP13.Text = "버림"
                                   p.btnCancel.PerformClick()
                               End Sub)

@@ -333,6 +333,8 @@ Public Class frmProp1
                 vStr = vdgView.Item(0).Item("Value8").ToString
                 If Not vStr = "" Then
                     lvStep51.Items.Clear()
+                    ' The default entry shown is gone, so selecting the first saved entry must not take the grid.
+                    vStep5index = -1
                     ' The saved list replaces the built-in default entries entirely.
                     vStr1 = Split(vStr, Chr(18))
                     For I = 0 To vStr1.Length - 1
